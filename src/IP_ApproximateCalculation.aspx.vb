@@ -1,0 +1,4 @@
+Partial Class IP_ApproximateCalculation
+    Inherits System.Web.UI.Page
+
+End Class
