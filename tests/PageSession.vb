@@ -32,27 +32,57 @@ Public Class PageSession
         Return If(found.Success, WebUtility.HtmlDecode(found.Groups(1).Value), Nothing)
     End Function
 
+    ''' <summary>Ticks the box of the repeater row whose hidden key field holds the key.</summary>
+    Public Sub TickRow(keyField As String, key As String, box As String)
+        Dim name As String = Fields.First(Function(f) f.Key.EndsWith("$" & keyField) AndAlso f.Value = key).Key
+        Fields(name.Substring(0, name.Length - keyField.Length) & box) = "on"
+    End Sub
+
+    ''' <summary>The values of a hidden field in every row of a repeater, in page order.</summary>
+    Public Function RowValues(repeater As String, field As String) As String()
+        Return Regex.Matches(Html, "name=""" & repeater & "\$ctl\d+\$" & field & """[^>]* value=""([^""]*)""").
+            Cast(Of Match)().Select(Function(m) m.Groups(1).Value).ToArray()
+    End Function
+
     ''' <summary>Posts the form with a submit button pressed, as a full postback.</summary>
     Public Function Click(button As String) As String
-        Return Post(button, button, "")
+        Return Post(button, "")
     End Function
 
     ''' <summary>Posts the form through __doPostBack(target), as a full postback.</summary>
     Public Function Raise(target As String) As String
-        Return Post(Nothing, target, "")
+        Return Post(Nothing, target)
     End Function
 
-    Private Function Post(button As String, target As String, asyncTarget As String) As String
-        Dim form As New NameValueCollection()
-        For Each field In Fields
-            form(field.Key) = field.Value
-        Next
-        form("__EVENTTARGET") = If(button Is Nothing, target, "")
-        form("__EVENTARGUMENT") = ""
-        If button IsNot Nothing Then form(button) = "pressed"
+    ''' <summary>
+    ''' Posts the form through __doPostBack(target) as the page's script manager does for a
+    ''' control in UpdatePanel1, and returns the partial response; the fields stay as they were.
+    ''' </summary>
+    Public Function RaiseAsync(target As String) As String
         Using client As New WebClient()
-            Load(Text.Encoding.UTF8.GetString(client.UploadValues(Url, form)))
+            client.Headers("X-MicrosoftAjax") = "Delta=true"
+            Dim values As NameValueCollection = Form(Nothing, target)
+            values("ScriptManager1") = "UpdatePanel1|" & target
+            values("__ASYNCPOST") = "true"
+            Return Text.Encoding.UTF8.GetString(client.UploadValues(Url, values))
+        End Using
+    End Function
+
+    Private Function Post(button As String, target As String) As String
+        Using client As New WebClient()
+            Load(Text.Encoding.UTF8.GetString(client.UploadValues(Url, Form(button, target))))
         End Using
         Return Html
+    End Function
+
+    Private Function Form(button As String, target As String) As NameValueCollection
+        Dim values As New NameValueCollection()
+        For Each field In Fields
+            values(field.Key) = field.Value
+        Next
+        values("__EVENTTARGET") = target
+        values("__EVENTARGUMENT") = ""
+        If button IsNot Nothing Then values(button) = "pressed"
+        Return values
     End Function
 End Class

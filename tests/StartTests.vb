@@ -10,7 +10,7 @@ Public Class StartTests
             Assert.Matches("<(input|select)[^>]* id=""" & field & """", page.Html)
         Next
         Assert.Contains("value="" Search [Alt+R]"" id=""btnSearch""", page.Html)
-        Assert.Matches("<button id=""btnClear""[^>]*>\s*Clear \[Alt\+C\]</button>", page.Html)
+        Assert.Matches("<button [^>]*id=""btnClear""[^>]*>\s*Clear \[Alt\+C\]</button>", page.Html)
         Assert.Contains("value="" Process "" id=""btnProcess""", page.Html)
         Assert.Contains("value=""Close [Alt+O]"" id=""btnClose""", page.Html)
         ' The search bar's table is opened and closed by blocks of the page's string resource.

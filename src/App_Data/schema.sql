@@ -1,6 +1,7 @@
 -- Schema of the page's data: one table a source, keyed by the admission (ip_no). Columns that
 -- the page compares or subtracts are NOT NULL with defaults. Each head's view gives the net
 -- AMOUNT that its bill lines show, and that the approximate list adds up.
+SET client_min_messages TO warning;
 DROP SCHEMA IF EXISTS public CASCADE;
 CREATE SCHEMA public;
 
@@ -162,3 +163,18 @@ CREATE VIEW v_pharmacybill AS
     SELECT *, bmn_gramt - bmn_disamt - bmn_mretamt AS amount, bmn_disamt AS disc, bmn_gramt AS gross,
            rpn_totcopayment AS copay, bmn_saletaxch - taxret AS nettax, bmn_mretamt AS ret
     FROM pharmacybill;
+
+-- One row an admission: each head's net, their sum (amount) and the advance received.
+CREATE VIEW v_approximate AS
+    SELECT a.*, p.sac_alias, p.ptc_ptname, p.ptc_mobile, p.ptc_email, p.ptc_type, h.*,
+           h.roomrent + h.service + h.visit + h.surgery + h.pharmacy + h.lab AS amount
+    FROM admission a
+    JOIN patient p ON p.pt_no = a.pt_no
+    CROSS JOIN LATERAL (SELECT
+        (SELECT COALESCE(SUM(amount), 0) FROM v_roomrent l WHERE l.ip_no = a.ip_no) AS roomrent,
+        (SELECT COALESCE(SUM(amount), 0) FROM v_service l WHERE l.ip_no = a.ip_no) AS service,
+        (SELECT COALESCE(SUM(amount), 0) FROM v_visit l WHERE l.ip_no = a.ip_no) AS visit,
+        (SELECT COALESCE(SUM(amount), 0) FROM v_surgery l WHERE l.ip_no = a.ip_no) AS surgery,
+        (SELECT COALESCE(SUM(amount), 0) FROM v_pharmacybill l WHERE l.ip_no = a.ip_no) AS pharmacy,
+        (SELECT COALESCE(SUM(amount), 0) FROM v_labbill l WHERE l.ip_no = a.ip_no) AS lab,
+        (SELECT COALESCE(SUM(amount), 0) FROM v_advance l WHERE l.ip_no = a.ip_no) AS advanceamount) h;
