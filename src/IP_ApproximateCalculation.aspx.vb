@@ -72,10 +72,12 @@ Partial Class IP_ApproximateCalculation
     ''' The approximate bill of each processed admission; with chkAdvance ticked a credit
     ''' patient's balance leaves the advance out.
     ''' </summary>
+    Private Function Approximate(ByVal ipNumbers As String()) As DataTable
+        Return GetTable(ApproximateSql, New NpgsqlParameter("exclude", chkAdvance.Checked), New NpgsqlParameter("ips", ipNumbers))
+    End Function
+
     Private Sub BindApproximate()
-        Dim bills As DataTable = GetTable(ApproximateSql,
-            New NpgsqlParameter("exclude", chkAdvance.Checked),
-            New NpgsqlParameter("ips", CType(ViewState("IpNumbers"), String())))
+        Dim bills As DataTable = Approximate(CType(ViewState("IpNumbers"), String()))
         rptApproximate.DataSource = bills
         rptApproximate.DataBind()
         grddummyapproximate.DataSource = bills
@@ -163,12 +165,11 @@ Partial Class IP_ApproximateCalculation
 
     ''' <summary>The advance received by mode, shown with the balance in ptpayment.</summary>
     Private Sub btpay_ServerClick(ByVal sender As Object, ByVal e As EventArgs) Handles btpay.ServerClick
-        Dim ip As New NpgsqlParameter("ip", hfIpNo.Value)
-        Dim advance As DataTable = GetTable("SELECT * FROM v_advance WHERE ip_no = @ip", ip)
+        Dim advance As DataTable = GetTable("SELECT * FROM v_advance WHERE ip_no = @ip", New NpgsqlParameter("ip", hfIpNo.Value))
         hfnetcash.Value = Amount(Total(advance, "arn_cash"))
         hfnetcheque.Value = Amount(Total(advance, "arn_cheque"))
         hfnetcard.Value = Amount(Total(advance, "arn_card"))
-        Dim bill As DataRow = GetTable(ApproximateSql, New NpgsqlParameter("exclude", chkAdvance.Checked), New NpgsqlParameter("ips", {hfIpNo.Value})).Rows(0)
+        Dim bill As DataRow = Approximate({hfIpNo.Value}).Rows(0)
         ptpayment.InnerHtml = "<table class=""CommonTable""><tr><th>Cash</th><th>Cheque</th><th>Card</th><th>Balance</th></tr><tr><td>" &
             hfnetcash.Value & "</td><td>" & hfnetcheque.Value & "</td><td>" & hfnetcard.Value & "</td><td>" & Amount(CDec(bill("balance"))) & "</td></tr></table>"
         ptpayment.Style("display") = "block"
