@@ -90,6 +90,6 @@ Public Class BillDetailsTests
         ' Every bill table has a tax heading but the advance's; the pastry table has one too.
         Assert.Equal(7, headings.Count)
         Assert.All(headings.Cast(Of Match)(), Sub(m) Assert.Equal(hidden, m.Groups(1).Value = "Display:none"))
-        Assert.Equal(hidden, Regex.IsMatch(page.Html, "id=""rptGeneralBill_ctl\d+_tdTax[^""]*""[^>]*style=""Display:none"""))
+        Assert.Equal(hidden, Regex.IsMatch(page.Html, "id=""rptGeneralBill_ctl\d+_td2[^""]*""[^>]*style=""Display:none"""))
     End Sub
 End Class

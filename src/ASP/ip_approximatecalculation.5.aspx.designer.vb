@@ -111,79 +111,15 @@ Partial Public Class ip_approximatecalculation_aspx
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control243() As HtmlTableCell
-        Dim cell As New HtmlTableCell("td")
-        cell.TemplateControl = Me
-        cell.ID = "tdAmount"
-        CType(cell, IAttributeAccessor).SetAttribute("style", "width: 7%;")
-        cell.Align = "left"
-        Dim parser As IParserAccessor = cell
-        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        Total" & vbCrLf & "                                    "))
-        Return cell
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control245() As Label
-        Dim label As New Label()
-        label.ApplyStyleSheetSkin(Me)
-        label.ID = "lblnetItem"
-        CType(label, IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
-        Return label
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control244() As HtmlTableCell
-        Dim cell As New HtmlTableCell("td")
-        cell.TemplateControl = Me
-        cell.ID = "tdBalance"
-        CType(cell, IAttributeAccessor).SetAttribute("style", "width: 8%;")
-        cell.Align = "right"
-        Dim parser As IParserAccessor = cell
-        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
-        parser.AddParsedSubObject(__BuildControl__control245())
-        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
-        Return cell
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control247() As Label
-        Dim label As New Label()
-        label.ApplyStyleSheetSkin(Me)
-        label.ID = "lblTottax"
-        CType(label, IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
-        Return label
-    End Function
-
-    <System.Diagnostics.DebuggerNonUserCode()>
-    Private Function __BuildControl__control246() As HtmlTableCell
-        Dim cell As New HtmlTableCell("td")
-        cell.TemplateControl = Me
-        cell.ID = "tdTax"
-        cell.Align = "right"
-        Dim parser As IParserAccessor = cell
-        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        "))
-        parser.AddParsedSubObject(__BuildControl__control247())
-        parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
-        AddHandler cell.DataBinding, AddressOf Me.__DataBinding__control246
-        Return cell
-    End Function
-
-    Public Sub __DataBinding__control246(ByVal sender As Object, ByVal e As EventArgs)
-        Dim target As HtmlTableCell = CType(sender, HtmlTableCell)
-        Dim Container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
-        CType(target, IAttributeAccessor).SetAttribute("style", Convert.ToString(IIf(hidTaxEnabled.Value = "N", "Display:none", "width: 8%;"), CultureInfo.CurrentCulture))
-    End Sub
-
-    <System.Diagnostics.DebuggerNonUserCode()>
     Private Sub __BuildControl__control242(ByVal __ctrl As Control)
         Dim emptyCell As String = vbCrLf & "                                    <td style=""width: 1%;"">" & vbCrLf & "                                    </td>"
         Dim parser As IParserAccessor = __ctrl
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                <tr>" & emptyCell & emptyCell & emptyCell & emptyCell & emptyCell & vbCrLf & "                                    "))
-        parser.AddParsedSubObject(__BuildControl__control243())
+        parser.AddParsedSubObject(__BuildControl__control173())
         parser.AddParsedSubObject(New LiteralControl(emptyCell & emptyCell & vbCrLf & "                                    "))
-        parser.AddParsedSubObject(__BuildControl__control244())
+        parser.AddParsedSubObject(__BuildControl__control174())
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
-        parser.AddParsedSubObject(__BuildControl__control246())
+        parser.AddParsedSubObject(__BuildControl__control176())
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                </tr>" & vbCrLf & "                                </table>" & vbCrLf & "                            "))
     End Sub
 
