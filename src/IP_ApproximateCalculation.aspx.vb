@@ -102,10 +102,10 @@ Partial Class IP_ApproximateCalculation
             Dim services As DataTable = BindLines(rptService, "v_service WHERE ip_no = @ip AND kind = 'S' ORDER BY svd_date")
             hidPastry.Value = Amount(Total(pastry, "amount"))
             services.Merge(pastry)
-            SetTotals(services, hfserviceamt, hfDiscservice, hfGrossservice, hfCopayService, "copay")
+            SetTotals(services, hfserviceamt, hfDiscservice, hfGrossservice, hfCopayService, "ip_copayment")
         End If
         If ShowHead(rptVisit, all OrElse sender Is btnVisit) Then
-            SetTotals(BindLines(rptVisit, "v_visit WHERE ip_no = @ip ORDER BY vsd_date"), hfvsitAmt, hfDiscvsitAmt, hfGrossvsitAmt, hfCopayVisit, "copay")
+            SetTotals(BindLines(rptVisit, "v_visit WHERE ip_no = @ip ORDER BY vsd_date"), hfvsitAmt, hfDiscvsitAmt, hfGrossvsitAmt, hfCopayVisit, "vsn_copayment")
         End If
         If ShowHead(rptSurgery, all OrElse sender Is btnSurgery) Then
             SetTotals(BindLines(rptSurgery, "v_surgery WHERE ip_no = @ip ORDER BY srd_date"), hfsurgerybill, hfDiscSurgeryamt, hfGrossSurgeryamt, hfCopaySurgery, "copay")
@@ -115,12 +115,12 @@ Partial Class IP_ApproximateCalculation
         End If
         If ShowHead(rptPharmacyBill, all OrElse sender Is btnPharmacy) Then
             Dim bills As DataTable = BindLines(rptPharmacyBill, "v_pharmacybill WHERE ip_no = @ip ORDER BY bmd_date")
-            SetTotals(bills, hfpharmacybill, hfDiscPharmacyamt, hfGrossPharmacyamt, hfCopayPharmacy, "copay")
+            SetTotals(bills, hfpharmacybill, hfDiscPharmacyamt, hfGrossPharmacyamt, hfCopayPharmacy, "rpn_totcopayment")
             hfpharmacyBillretun.Value = Amount(Total(bills, "ret"))
         End If
         If ShowHead(rptGeneralBill, all OrElse sender Is btnLab) Then
             Dim bills As DataTable = BindLines(rptGeneralBill, "v_labbill WHERE ip_no = @ip ORDER BY bmd_date")
-            SetTotals(bills, hfgeneralbill, hfDiscGeneralamt, hfGrossGeneralamt, hfCopayGeneral, "copay")
+            SetTotals(bills, hfgeneralbill, hfDiscGeneralamt, hfGrossGeneralamt, hfCopayGeneral, "rpn_copayment")
             hflabbilretun.Value = Amount(Total(bills, "ret"))
         End If
         divPatientBillSerach.Style("display") = "block"

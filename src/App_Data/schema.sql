@@ -123,24 +123,23 @@ CREATE TABLE pharmacybill (
     rpn_finalptpayable numeric(12,2) NOT NULL DEFAULT 0
 );
 
--- Every view gives AMOUNT (the net that the line shows), DISC, GROSS, COPAY and NETTAX.
+-- Every view gives AMOUNT (the net that the line shows), DISC and GROSS, and most NETTAX.
+-- The co-payment is the line's own column, but for surgery (COPAY: its two co-payments).
 CREATE VIEW v_roomrent AS
-    SELECT *, rent AS amount, discamt AS disc, rent + discamt AS gross, 0::numeric AS copay, tax AS nettax
+    SELECT *, rent AS amount, discamt AS disc, rent + discamt AS gross, tax AS nettax
     FROM roomrent;
 
 CREATE VIEW v_service AS
     SELECT *, (svn_qty * svn_rate)::numeric(12,2) AS gross, (svn_qty * svn_rate - svn_disamt)::numeric(12,2) AS amount,
            svn_disamt AS disc,
            CASE WHEN svn_qty * svn_rate = 0 THEN 0 ELSE round(svn_disamt * 100 / (svn_qty * svn_rate), 2) END AS conperc,
-           round((svn_qty * svn_rate - svn_disamt) * ip_copaymentper / 100, 2) AS ip_copayment,
-           round((svn_qty * svn_rate - svn_disamt) * ip_copaymentper / 100, 2) AS copay, tottax AS nettax
+           round((svn_qty * svn_rate - svn_disamt) * ip_copaymentper / 100, 2) AS ip_copayment, tottax AS nettax
     FROM service;
 
 CREATE VIEW v_visit AS
     SELECT *, vsn_rate - vsn_disamt AS amount, vsn_rate AS gross, vsn_disamt AS disc,
            CASE WHEN vsn_rate = 0 THEN 0 ELSE round(vsn_disamt * 100 / vsn_rate, 2) END AS conperc,
-           round((vsn_rate - vsn_disamt) * vsn_copaymentper / 100, 2) AS vsn_copayment,
-           round((vsn_rate - vsn_disamt) * vsn_copaymentper / 100, 2) AS copay, tottax AS nettax
+           round((vsn_rate - vsn_disamt) * vsn_copaymentper / 100, 2) AS vsn_copayment, tottax AS nettax
     FROM visit;
 
 CREATE VIEW v_surgery AS
@@ -155,13 +154,13 @@ CREATE VIEW v_advance AS
 
 CREATE VIEW v_labbill AS
     SELECT *, (pdn_qty * pdn_rate - bmn_disamt - bmn_refund)::numeric(12,2) AS amount, bmn_disamt AS disc,
-           (pdn_qty * pdn_rate)::numeric(12,2) AS gross, rpn_copayment AS copay, tottax - rettax AS nettax,
+           (pdn_qty * pdn_rate)::numeric(12,2) AS gross, tottax - rettax AS nettax,
            bmn_refund AS ret
     FROM labbill;
 
 CREATE VIEW v_pharmacybill AS
     SELECT *, bmn_gramt - bmn_disamt - bmn_mretamt AS amount, bmn_disamt AS disc, bmn_gramt AS gross,
-           rpn_totcopayment AS copay, bmn_saletaxch - taxret AS nettax, bmn_mretamt AS ret
+           bmn_saletaxch - taxret AS nettax, bmn_mretamt AS ret
     FROM pharmacybill;
 
 -- One row an admission: each head's net, their sum (amount) and the advance received.
