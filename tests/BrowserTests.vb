@@ -55,6 +55,12 @@ Public Class BrowserTests
         WaitFor("document.getElementById('trSum') !== null")
         Assert.Equal("3500.00", Element("#hftotRoomRent").GetAttribute("value"))
         Assert.True(Element("#btnSummary").Displayed)
+        browser.ExecuteScript("window.scrollTo(0, document.body.scrollHeight);")
+        Element("#btnDetail").Click()
+        browser.SwitchTo().Window(browser.WindowHandles(1))
+        Assert.Contains("Appendectomy", browser.FindElement(By.TagName("body")).Text)
+        browser.Close()
+        browser.SwitchTo().Window(browser.WindowHandles(0))
 
         Element("#tblApproximate tr:nth-of-type(1) td[data-button=btpay]").Click()
         WaitFor("document.getElementById('ptpayment').style.display === 'block'")

@@ -52,14 +52,16 @@
         document.body.removeChild(link);
     }
 
-    // State that each response renders afresh: the date boxes, the print and export buttons. No
-    // date picker is shipped, so the date boxes take the date typed as DD/MM/YYYY.
+    // State that each response renders afresh: the date boxes, the print and export buttons, and
+    // room below the page for the fixed footer of approximate mode, so that its end scrolls clear
+    // of it. No date picker is shipped, so the date boxes take the date typed as DD/MM/YYYY.
     function refresh() {
         ['txtDateFrom', 'txtFrom'].forEach(function (id) { if ($(id)) $(id).readOnly = false; });
         if ($('chkFrom')) $('txtDateFrom').disabled = !$('chkFrom').checked;
         $('divPrintPreview').style.display = $('trSum') ? 'block' : 'none';
         var grid = $('grddummyapproximate');
         $('btnExportExcel').style.display = grid && grid.rows.length > 1 ? 'inline-block' : 'none';
+        document.body.style.paddingBottom = $('divFooterTools1').offsetHeight + 'px';
     }
 
     document.addEventListener('click', function (e) {
@@ -85,4 +87,5 @@
         refresh();
         Sys.WebForms.PageRequestManager.getInstance().add_endRequest(refresh);
     });
+    window.addEventListener('resize', refresh);
 })();
