@@ -470,7 +470,7 @@ Partial Public Class ip_approximatecalculation_aspx
 
         __ctrl.TemplateControl = Me
 
-        __ctrl.SetStaticString(0, vbCrLf & "                                <body>" & vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td style=""width: 2%;"">" & vbCrLf & "                                            ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                <tbody>" & vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td style=""width: 2%;"">" & vbCrLf & "                                            ")
 
         __ctrl.SetStaticString(1, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 2%;"">" & vbCrLf & "                                            ")
 

@@ -202,7 +202,7 @@ Namespace ASP
             parser.AddParsedSubObject(ctl310)
             ctl311 = Me.__BuildControl__control311()
             parser.AddParsedSubObject(ctl311)
-            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                </body>" & vbCrLf & "                            "))
+            parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        </td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                </tbody>" & vbCrLf & "                            "))
         End Sub
 
         <System.Diagnostics.DebuggerNonUserCode()> _

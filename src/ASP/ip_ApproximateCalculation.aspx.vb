@@ -431,7 +431,7 @@ Partial Public Class ip_approximatecalculation_aspx
 
         ' Only a value equal to "Y" ticks the box; any other value leaves it unticked. IIf returns
         ' Object, hence the CBool.
-        __ctrl.Checked = CBool(IIf(Container.DataItem("Insured") = "Y", True, False))
+        __ctrl.Checked = CBool(IIf(System.Convert.ToString(Container.DataItem("Insured"), System.Globalization.CultureInfo.CurrentCulture) = "Y", True, False))
 
     End Sub
 
