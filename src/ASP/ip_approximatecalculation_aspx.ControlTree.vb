@@ -27,18 +27,15 @@ Partial Public Class ip_approximatecalculation_aspx
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlupPrint() As UpdatePanel
-        Dim result As UpdatePanel
         Dim panel As UpdatePanel = New UpdatePanel()
         upPrint = panel
         panel.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control325))
         panel.ID = "upPrint"
-        result = panel
-        Return result
+        Return panel
     End Function
 
     <DebuggerNonUserCode()>
     Private Function __BuildControlform1() As HtmlForm
-        Dim result As HtmlForm
         Dim pageForm As HtmlForm = New HtmlForm()
         form1 = pageForm
         pageForm.ID = "form1"
@@ -67,8 +64,7 @@ Partial Public Class ip_approximatecalculation_aspx
         printPanel = __BuildControlupPrint()
         parser.AddParsedSubObject(printPanel)
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "    </div>" & vbCrLf & "    <iframe id=""CallingPageDiv1"" style=""width: 700px; height: 600px; border: 0px; display: none"">" & vbCrLf & "    </iframe>" & vbCrLf & "    "))
-        result = pageForm
-        Return result
+        Return pageForm
     End Function
 
     <DebuggerNonUserCode()>

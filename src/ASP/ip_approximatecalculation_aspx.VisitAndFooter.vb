@@ -10,7 +10,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control305() As Label
-            Dim result As Label
             Dim ctrl As Label = New Label()
             ctrl.TemplateControl = Me
             ctrl.ApplyStyleSheetSkin(Me)
@@ -18,8 +17,7 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
             ctrl.CssClass = "lblDecimalPer"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control305
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control305(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -31,7 +29,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control306() As Label
-            Dim result As Label
             Dim ctrl As Label = New Label()
             ctrl.TemplateControl = Me
             ctrl.ApplyStyleSheetSkin(Me)
@@ -39,8 +36,7 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
             ctrl.CssClass = "lblDecimal"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control306
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control306(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -52,14 +48,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control307() As DataBoundLiteralControl
-            Dim result As DataBoundLiteralControl
             Dim ctrl As DataBoundLiteralControl = New DataBoundLiteralControl(2, 1)
             ctrl.TemplateControl = Me
             ctrl.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style='")
             ctrl.SetStaticString(1, "'>" & vbCrLf & "                                            ")
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBind__control307
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBind__control307(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -71,7 +65,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control308() As Label
-            Dim result As Label
             Dim ctrl As Label = New Label()
             ctrl.TemplateControl = Me
             ctrl.ApplyStyleSheetSkin(Me)
@@ -79,8 +72,7 @@ Namespace ASP
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
             ctrl.CssClass = "lblDecimal"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control308
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control308(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -92,14 +84,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control309() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hidTottax"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control309
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control309(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -111,14 +101,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control310() As DataBoundLiteralControl
-            Dim result As DataBoundLiteralControl
             Dim ctrl As DataBoundLiteralControl = New DataBoundLiteralControl(2, 1)
             ctrl.TemplateControl = Me
             ctrl.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: center;"">" & vbCrLf & "                                            ")
             ctrl.SetStaticString(1, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: center"">" & vbCrLf & "                                            ")
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBind__control310
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBind__control310(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -130,14 +118,12 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control311() As HtmlInputCheckBox
-            Dim result As HtmlInputCheckBox
             Dim ctrl As HtmlInputCheckBox = New HtmlInputCheckBox()
             ctrl.TemplateControl = Me
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "checkbox")
             ctrl.ID = "chkPk"
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control311
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control311(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -207,7 +193,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control313() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim ctrl As HtmlTableCell = New HtmlTableCell("td")
             ctrl.TemplateControl = Me
             ctrl.ID = "tdAmount"
@@ -215,25 +200,21 @@ Namespace ASP
             ctrl.Align = "right"
             Dim parser As IParserAccessor = CType(ctrl, IParserAccessor)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                        Total" & vbCrLf & "                                    "))
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control315() As Label
-            Dim result As Label
             Dim ctrl As Label = New Label()
             ctrl.ApplyStyleSheetSkin(Me)
             ctrl.ID = "lblnetItem"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
             ctrl.Text = "Total"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control314() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim ctrl As HtmlTableCell = New HtmlTableCell("td")
             ctrl.TemplateControl = Me
             ctrl.ID = "tdBalance"
@@ -245,24 +226,20 @@ Namespace ASP
             childLabel = Me.__BuildControl__control315()
             parser.AddParsedSubObject(childLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control317() As Label
-            Dim result As Label
             Dim ctrl As Label = New Label()
             ctrl.ApplyStyleSheetSkin(Me)
             ctrl.ID = "lblTottax"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControl__control316() As HtmlTableCell
-            Dim result As HtmlTableCell
             Dim ctrl As HtmlTableCell = New HtmlTableCell("td")
             ctrl.TemplateControl = Me
             ctrl.ID = "td3"
@@ -274,8 +251,7 @@ Namespace ASP
             parser.AddParsedSubObject(childLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                                    "))
             AddHandler ctrl.DataBinding, AddressOf Me.__DataBinding__control316
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         Public Sub __DataBinding__control316(ByVal sender As Object, ByVal e As System.EventArgs)
@@ -303,7 +279,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControlrptVisit() As Repeater
-            Dim result As Repeater
             Dim ctrl As Repeater = New Repeater()
             Me.rptVisit = ctrl
             ctrl.HeaderTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control293))
@@ -311,13 +286,11 @@ Namespace ASP
             ctrl.FooterTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf Me.__BuildControl__control312))
             ctrl.ID = "rptVisit"
             ctrl.Visible = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControldvdBillSearch() As HtmlGenericControl
-            Dim result As HtmlGenericControl
             Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
             Me.dvdBillSearch = ctrl
             ctrl.ID = "dvdBillSearch"
@@ -349,13 +322,11 @@ Namespace ASP
             visitRepeater = Me.__BuildControlrptVisit()
             parser.AddParsedSubObject(visitRepeater)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                    "))
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControldivPatientBillSerach() As HtmlGenericControl
-            Dim result As HtmlGenericControl
             Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
             Me.divPatientBillSerach = ctrl
             ctrl.TemplateControl = Me
@@ -368,24 +339,20 @@ Namespace ASP
             billSearchDiv = Me.__BuildControldvdBillSearch()
             parser.AddParsedSubObject(billSearchDiv)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                "))
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControlhdnpage() As HtmlInputHidden
-            Dim result As HtmlInputHidden
             Dim ctrl As HtmlInputHidden = New HtmlInputHidden()
             Me.hdnpage = ctrl
             CType(ctrl, IAttributeAccessor).SetAttribute("type", "hidden")
             ctrl.ID = "hdnpage"
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControlbtnProcess() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             Me.btnProcess = ctrl
             ctrl.ApplyStyleSheetSkin(Me)
@@ -394,13 +361,11 @@ Namespace ASP
             ctrl.Text = " Process "
             ctrl.ToolTip = "Process"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "height: 30px; width: 100px;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControlbtnClose() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             Me.btnClose = ctrl
             ctrl.ApplyStyleSheetSkin(Me)
@@ -411,13 +376,11 @@ Namespace ASP
             ctrl.AccessKey = "O"
             ctrl.ToolTip = "Close [Alt+O]"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "height: 30px;" & vbCrLf & "                                width: 100px;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControldivFooterTools() As HtmlGenericControl
-            Dim result As HtmlGenericControl
             Dim ctrl As HtmlGenericControl = New HtmlGenericControl("div")
             Me.divFooterTools = ctrl
             ctrl.TemplateControl = Me
@@ -437,26 +400,22 @@ Namespace ASP
             closeButton = Me.__BuildControlbtnClose()
             parser.AddParsedSubObject(closeButton)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf & "                        </td>" & vbCrLf & "                    </tr>" & vbCrLf & "                </table>" & vbCrLf & "            "))
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControlchkAdvance() As CheckBox
-            Dim result As CheckBox
             Dim ctrl As CheckBox = New CheckBox()
             Me.chkAdvance = ctrl
             ctrl.ApplyStyleSheetSkin(Me)
             ctrl.ID = "chkAdvance"
             ctrl.Enabled = True
             ctrl.Checked = False
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControlbtnRoomRent() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             Me.btnRoomRent = ctrl
             ctrl.ApplyStyleSheetSkin(Me)
@@ -466,13 +425,11 @@ Namespace ASP
             ctrl.Text = " Search "
             ctrl.ToolTip = "Process [Alt+R]"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "height: 30px; width: 100px;" & vbCrLf & "                                display: none;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControlbtnService() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             Me.btnService = ctrl
             ctrl.ApplyStyleSheetSkin(Me)
@@ -482,13 +439,11 @@ Namespace ASP
             ctrl.Text = " Search "
             ctrl.ToolTip = "Process [Alt+R]"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "height: 30px; width: 100px;" & vbCrLf & "                                display: none;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControlbtnVisit() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             Me.btnVisit = ctrl
             ctrl.ApplyStyleSheetSkin(Me)
@@ -498,13 +453,11 @@ Namespace ASP
             ctrl.Text = " Search "
             ctrl.ToolTip = "Process [Alt+R]"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "height: 30px; width: 100px; display: none;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
 
         <System.Diagnostics.DebuggerNonUserCode()> _
         Private Function __BuildControlbtnSurgery() As Button
-            Dim result As Button
             Dim ctrl As Button = New Button()
             Me.btnSurgery = ctrl
             ctrl.ApplyStyleSheetSkin(Me)
@@ -514,8 +467,7 @@ Namespace ASP
             ctrl.Text = " Search "
             ctrl.ToolTip = "Process [Alt+R]"
             CType(ctrl, IAttributeAccessor).SetAttribute("Style", "height: 30px; width: 100px;" & vbCrLf & "                                display: none;")
-            result = ctrl
-            Return result
+            Return ctrl
         End Function
     End Class
 End Namespace
