@@ -18,7 +18,7 @@ Partial Public Class ip_approximatecalculation_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        Total" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        Total" & vbCrLf & "                                    "))
 
         Return __ctrl
 
@@ -37,7 +37,7 @@ Partial Public Class ip_approximatecalculation_aspx
 
         __ctrl.CssClass = "lblDecimal"
 
-        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            text-align: right;")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & vbCrLf & "                                            text-align: right;")
 
         Return __ctrl
 
@@ -59,13 +59,13 @@ Partial Public Class ip_approximatecalculation_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.Label = Me.__BuildControl__control200()
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    "))
 
         Return __ctrl
 
@@ -84,7 +84,7 @@ Partial Public Class ip_approximatecalculation_aspx
 
         __ctrl.CssClass = "lblDecimal"
 
-        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            text-align: right;")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & vbCrLf & "                                            text-align: right;")
 
         Return __ctrl
 
@@ -104,13 +104,13 @@ Partial Public Class ip_approximatecalculation_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.Label = Me.__BuildControl__control202()
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    "))
 
         AddHandler __ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control201)
 
@@ -142,13 +142,13 @@ Partial Public Class ip_approximatecalculation_aspx
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""width: 1%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    <td style=""width: 1%;"">" & vbCrLf & "                                    </td>" & vbCrLf & "                                    "))
 
         Dim __ctrl2 As System.Web.UI.HtmlControls.HtmlTableCell = Me.__BuildControl__control199()
 
         __parser.AddParsedSubObject(__ctrl2)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""width: 1%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""width: 1%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    <td style=""width: 1%;"">" & vbCrLf & "                                    </td>" & vbCrLf & "                                    <td style=""width: 1%;"">" & vbCrLf & "                                    </td>" & vbCrLf & "                                    "))
 
         Dim __ctrl3 As System.Web.UI.HtmlControls.HtmlTableCell = Me.__BuildControl__control201()
 
@@ -198,9 +198,9 @@ Partial Public Class ip_approximatecalculation_aspx
         __ctrl = New System.Web.UI.DataBoundLiteralControl(2, 1)
         __ctrl.TemplateControl = Me
 
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <body>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl.SetStaticString(0, "" & vbCrLf & "                                <body>" & vbCrLf & "                                    " & vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td style=""width: 1%;"">" & vbCrLf & "                                            ")
 
-        __ctrl.SetStaticString(1, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl.SetStaticString(1, "" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: right;"">" & vbCrLf & "                                            ")
 
         AddHandler __ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBind__control205)
 
@@ -433,7 +433,7 @@ Partial Public Class ip_approximatecalculation_aspx
 
         __ctrl.CssClass = "lblDecimal"
 
-        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                text-align: right;")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & vbCrLf & "                                                text-align: right;")
 
         AddHandler __ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBinding__control212)
 
@@ -493,9 +493,9 @@ Partial Public Class ip_approximatecalculation_aspx
         __ctrl = New System.Web.UI.DataBoundLiteralControl(2, 1)
         __ctrl.TemplateControl = Me
 
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; padding-left: 10px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl.SetStaticString(0, "" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; padding-left: 10px;"">" & vbCrLf & "                                            ")
 
-        __ctrl.SetStaticString(1, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </body>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+        __ctrl.SetStaticString(1, "" & vbCrLf & "                                        </td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                </body>" & vbCrLf & "                            ")
 
         AddHandler __ctrl.DataBinding, New System.EventHandler(AddressOf Me.__DataBind__control214)
 
@@ -529,43 +529,43 @@ Partial Public Class ip_approximatecalculation_aspx
 
         __parser.AddParsedSubObject(__ctrl2)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
 
         Dim __ctrl3 As System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControl__control207()
 
         __parser.AddParsedSubObject(__ctrl3)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: right;"">" & vbCrLf & "                                            "))
 
         Dim __ctrl4 As System.Web.UI.WebControls.Label = Me.__BuildControl__control208()
 
         __parser.AddParsedSubObject(__ctrl4)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
 
         Dim __ctrl5 As System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControl__control209()
 
         __parser.AddParsedSubObject(__ctrl5)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: right;"">" & vbCrLf & "                                            "))
 
         Dim __ctrl6 As System.Web.UI.WebControls.Label = Me.__BuildControl__control210()
 
         __parser.AddParsedSubObject(__ctrl6)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
 
         Dim __ctrl7 As System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControl__control211()
 
         __parser.AddParsedSubObject(__ctrl7)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: right;"">" & vbCrLf & "                                            "))
 
         Dim __ctrl8 As System.Web.UI.WebControls.Label = Me.__BuildControl__control212()
 
         __parser.AddParsedSubObject(__ctrl8)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
 
         Dim __ctrl9 As System.Web.UI.HtmlControls.HtmlInputHidden = Me.__BuildControl__control213()
 
@@ -610,13 +610,13 @@ Partial Public Class ip_approximatecalculation_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.Label = Me.__BuildControl__control217()
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    "))
 
         Return __ctrl
 
@@ -655,13 +655,13 @@ Partial Public Class ip_approximatecalculation_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.Label = Me.__BuildControl__control219()
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    "))
 
         Return __ctrl
 
@@ -700,13 +700,13 @@ Partial Public Class ip_approximatecalculation_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.Label = Me.__BuildControl__control221()
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    "))
 
         Return __ctrl
 
@@ -745,13 +745,13 @@ Partial Public Class ip_approximatecalculation_aspx
 
         Dim __parser As System.Web.UI.IParserAccessor = __ctrl
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        "))
 
         Dim __ctrl1 As System.Web.UI.WebControls.Label = Me.__BuildControl__control223()
 
         __parser.AddParsedSubObject(__ctrl1)
 
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    "))
 
         Return __ctrl
 

@@ -7,16 +7,16 @@ Partial Public Class ip_approximatecalculation_aspx
         __parser.AddParsedSubObject(Me.CreateResourceBasedLiteralControl(74692, 307, True))
         Dim __ctrl2 As System.Web.UI.Control = Me.__BuildControl__control216()
         __parser.AddParsedSubObject(__ctrl2)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                    "))
         Dim __ctrl3 As System.Web.UI.Control = Me.__BuildControl__control218()
         __parser.AddParsedSubObject(__ctrl3)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                    "))
         Dim __ctrl4 As System.Web.UI.Control = Me.__BuildControl__control220()
         __parser.AddParsedSubObject(__ctrl4)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                    "))
         Dim __ctrl5 As System.Web.UI.Control = Me.__BuildControl__control222()
         __parser.AddParsedSubObject(__ctrl5)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""width: 1%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl(vbCrLf & "                                    <td style=""width: 1%;"">" & vbCrLf & "                                    </td>" & vbCrLf & "                                </tr>" & vbCrLf & "                                </table>" & vbCrLf & "                            "))
     End Sub
 
     Private Function __BuildControlrptAdvance() As System.Web.UI.WebControls.Repeater
@@ -33,8 +33,8 @@ Partial Public Class ip_approximatecalculation_aspx
     Private Function __BuildControl__control225() As System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As New System.Web.UI.DataBoundLiteralControl(2, 1)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <table id=""tblGeneralBill"" style=""margin-top: 1px; width: 100%;"" border=""0"" class=""CommonTable""" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    cellspacing=""0"" cellpadding=""5"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <thead>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th width=""1%"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Sl#" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th width=""1%"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Bill#" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th width=""10%"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Date" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th width=""15%"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Description" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""width: 10%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Qty" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""width: 10%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Rate" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""width: 10%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Discount" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""width: 10%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Refund Amount" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""width: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Net Amount" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style='")
-        __ctrl.SetStaticString(1, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Tax Amount" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </thead>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                <table id=""tblGeneralBill"" style=""margin-top: 1px; width: 100%;"" border=""0"" class=""CommonTable""" & vbCrLf & "                                    cellspacing=""0"" cellpadding=""5"">" & vbCrLf & "                                    <thead>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <th width=""1%"">" & vbCrLf & "                                                Sl#" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th width=""1%"">" & vbCrLf & "                                                Bill#" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th width=""10%"">" & vbCrLf & "                                                Date" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th width=""15%"">" & vbCrLf & "                                                Description" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""width: 10%; text-align: right;"">" & vbCrLf & "                                                Qty" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""width: 10%; text-align: right;"">" & vbCrLf & "                                                Rate" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""width: 10%; text-align: right;"">" & vbCrLf & "                                                Discount" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""width: 10%; text-align: right;"">" & vbCrLf & "                                                Refund Amount" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""width: 1%; text-align: right;"">" & vbCrLf & "                                                Net Amount" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style='")
+        __ctrl.SetStaticString(1, "'>" & vbCrLf & "                                                Tax Amount" & vbCrLf & "                                            </th>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </thead>" & vbCrLf & "                            ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control225
         Return __ctrl
     End Function
@@ -56,12 +56,12 @@ Partial Public Class ip_approximatecalculation_aspx
     Private Function __BuildControl__control227() As System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As New System.Web.UI.DataBoundLiteralControl(6, 5)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""width: 1%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
-        __ctrl.SetStaticString(1, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""width: 1%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
-        __ctrl.SetStaticString(2, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""width: 1%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
-        __ctrl.SetStaticString(3, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""width: 1%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
-        __ctrl.SetStaticString(4, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""width: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
-        __ctrl.SetStaticString(5, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                <tr>" & vbCrLf & "                                    <td style=""width: 1%;"">" & vbCrLf & "                                        ")
+        __ctrl.SetStaticString(1, vbCrLf & "                                    </td>" & vbCrLf & "                                    <td style=""width: 1%;"">" & vbCrLf & "                                        ")
+        __ctrl.SetStaticString(2, vbCrLf & "                                    </td>" & vbCrLf & "                                    <td style=""width: 1%;"">" & vbCrLf & "                                        ")
+        __ctrl.SetStaticString(3, vbCrLf & "                                    </td>" & vbCrLf & "                                    <td style=""width: 1%;"">" & vbCrLf & "                                        ")
+        __ctrl.SetStaticString(4, vbCrLf & "                                    </td>" & vbCrLf & "                                    <td style=""width: 1%; text-align: right;"">" & vbCrLf & "                                        ")
+        __ctrl.SetStaticString(5, vbCrLf & "                                        ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control227
         Return __ctrl
     End Function
@@ -101,7 +101,7 @@ Partial Public Class ip_approximatecalculation_aspx
         __ctrl.ApplyStyleSheetSkin(Me.Page)
         __ctrl.ID = "lblBilRate"
         __ctrl.CssClass = "lblDecimal"
-        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            text-align: right;")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & vbCrLf & "                                            text-align: right;")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control229
         Return __ctrl
     End Function
@@ -154,7 +154,7 @@ Partial Public Class ip_approximatecalculation_aspx
         __ctrl.ApplyStyleSheetSkin(Me.Page)
         __ctrl.ID = "lblBilDiscount"
         __ctrl.CssClass = "lblDecimal"
-        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            text-align: right;")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & vbCrLf & "                                            text-align: right;")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control232
         Return __ctrl
     End Function
@@ -224,7 +224,7 @@ Partial Public Class ip_approximatecalculation_aspx
         __ctrl.ApplyStyleSheetSkin(Me.Page)
         __ctrl.ID = "lblRefundAmt"
         __ctrl.CssClass = "lblDecimal"
-        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            text-align: right;")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & vbCrLf & "                                            text-align: right;")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control236
         Return __ctrl
     End Function
@@ -243,7 +243,7 @@ Partial Public Class ip_approximatecalculation_aspx
         __ctrl.ApplyStyleSheetSkin(Me.Page)
         __ctrl.ID = "lblBilNet"
         __ctrl.CssClass = "lblDecimal"
-        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            text-align: right;")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & vbCrLf & "                                            text-align: right;")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control237
         Return __ctrl
     End Function
@@ -276,8 +276,8 @@ Partial Public Class ip_approximatecalculation_aspx
     Private Function __BuildControl__control239() As System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As New System.Web.UI.DataBoundLiteralControl(2, 1)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style='")
-        __ctrl.SetStaticString(1, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        ")
+        __ctrl.SetStaticString(0, vbCrLf & "                                    </td>" & vbCrLf & "                                    <td style='")
+        __ctrl.SetStaticString(1, "'>" & vbCrLf & "                                        ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control239
         Return __ctrl
     End Function
@@ -296,7 +296,7 @@ Partial Public Class ip_approximatecalculation_aspx
         __ctrl.ApplyStyleSheetSkin(Me.Page)
         __ctrl.ID = "lblBilTax"
         __ctrl.CssClass = "lblDecimal"
-        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            text-align: right;")
+        CType(__ctrl, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & vbCrLf & "                                            text-align: right;")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control240
         Return __ctrl
     End Function

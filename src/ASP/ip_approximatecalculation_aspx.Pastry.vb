@@ -28,14 +28,14 @@ Partial Public Class ip_approximatecalculation_aspx
         Dim __ctrl As System.Web.UI.DataBoundLiteralControl
         __ctrl = New System.Web.UI.DataBoundLiteralControl(8, 7)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <body>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        __ctrl.SetStaticString(1, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; padding-left: 5px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        __ctrl.SetStaticString(2, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td title=""  ")
-        __ctrl.SetStaticString(3, """ style=""width: 1%; padding-left: 5px;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            max-width: 100px; text-overflow: ellipsis; overflow: hidden;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        __ctrl.SetStaticString(4, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td title="" ")
-        __ctrl.SetStaticString(5, """ style=""width: 1%; padding-left: 5px;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            max-width: 150px; text-overflow: ellipsis; overflow: hidden;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        __ctrl.SetStaticString(6, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        __ctrl.SetStaticString(7, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl.SetStaticString(0, "" & vbCrLf & "                                <body>" & vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td style=""width: 1%;"">" & vbCrLf & "                                            ")
+        __ctrl.SetStaticString(1, "" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; padding-left: 5px;"">" & vbCrLf & "                                            ")
+        __ctrl.SetStaticString(2, "" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td title=""  ")
+        __ctrl.SetStaticString(3, """ style=""width: 1%; padding-left: 5px;" & vbCrLf & "                                            max-width: 100px; text-overflow: ellipsis; overflow: hidden;"">" & vbCrLf & "                                            ")
+        __ctrl.SetStaticString(4, "" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td title="" ")
+        __ctrl.SetStaticString(5, """ style=""width: 1%; padding-left: 5px;" & vbCrLf & "                                            max-width: 150px; text-overflow: ellipsis; overflow: hidden;"">" & vbCrLf & "                                            ")
+        __ctrl.SetStaticString(6, "" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: right;"">" & vbCrLf & "                                            ")
+        __ctrl.SetStaticString(7, "" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: right;"">" & vbCrLf & "                                            ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control181
         Return __ctrl
     End Function
@@ -69,7 +69,7 @@ Partial Public Class ip_approximatecalculation_aspx
         __ctrl.ApplyStyleSheetSkin(Me.Page)
         __ctrl.ID = "lblSvrRate"
         __ctrl.CssClass = "lblDecimal"
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 100%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                text-align: right;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 100%;" & vbCrLf & "                                                text-align: right;")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control182
         Return __ctrl
     End Function
@@ -98,7 +98,7 @@ Partial Public Class ip_approximatecalculation_aspx
         __ctrl.ApplyStyleSheetSkin(Me.Page)
         __ctrl.ID = "lblTotTax"
         __ctrl.CssClass = "lblDecimalPer"
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                text-align: right;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & vbCrLf & "                                                text-align: right;")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control183
         Return __ctrl
     End Function
@@ -293,7 +293,7 @@ Partial Public Class ip_approximatecalculation_aspx
         __ctrl.ApplyStyleSheetSkin(Me.Page)
         __ctrl.ID = "Label3"
         __ctrl.CssClass = "lblDecimalPer"
-        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                text-align: right;")
+        CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & vbCrLf & "                                                text-align: right;")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control190
         Return __ctrl
     End Function
@@ -348,8 +348,8 @@ Partial Public Class ip_approximatecalculation_aspx
         Dim __ctrl As System.Web.UI.DataBoundLiteralControl
         __ctrl = New System.Web.UI.DataBoundLiteralControl(2, 1)
         __ctrl.TemplateControl = Me
-        __ctrl.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style='")
-        __ctrl.SetStaticString(1, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        __ctrl.SetStaticString(0, "" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style='")
+        __ctrl.SetStaticString(1, "'>" & vbCrLf & "                                            ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control192
         Return __ctrl
     End Function
@@ -489,39 +489,39 @@ Partial Public Class ip_approximatecalculation_aspx
         Dim __ctrl2 As System.Web.UI.WebControls.Label
         __ctrl2 = Me.__BuildControl__control182
         __parser.AddParsedSubObject(__ctrl2)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: right;"">" & vbCrLf & "                                            "))
         Dim __ctrl3 As System.Web.UI.WebControls.Label
         __ctrl3 = Me.__BuildControl__control183
         __parser.AddParsedSubObject(__ctrl3)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: right;"">" & vbCrLf & "                                            "))
         Dim __ctrl4 As System.Web.UI.WebControls.Label
         __ctrl4 = Me.__BuildControl__control184
         __parser.AddParsedSubObject(__ctrl4)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: right;"">" & vbCrLf & "                                            "))
         Dim __ctrl5 As System.Web.UI.WebControls.Label
         __ctrl5 = Me.__BuildControl__control185
         __parser.AddParsedSubObject(__ctrl5)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
         Dim __ctrl6 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl6 = Me.__BuildControl__control186
         __parser.AddParsedSubObject(__ctrl6)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
         Dim __ctrl7 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl7 = Me.__BuildControl__control187
         __parser.AddParsedSubObject(__ctrl7)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
         Dim __ctrl8 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl8 = Me.__BuildControl__control188
         __parser.AddParsedSubObject(__ctrl8)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
         Dim __ctrl9 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl9 = Me.__BuildControl__control189
         __parser.AddParsedSubObject(__ctrl9)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: right;"">" & vbCrLf & "                                            "))
         Dim __ctrl10 As System.Web.UI.WebControls.Label
         __ctrl10 = Me.__BuildControl__control190
         __parser.AddParsedSubObject(__ctrl10)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: right;"">" & vbCrLf & "                                            "))
         Dim __ctrl11 As System.Web.UI.WebControls.Label
         __ctrl11 = Me.__BuildControl__control191
         __parser.AddParsedSubObject(__ctrl11)
@@ -531,19 +531,19 @@ Partial Public Class ip_approximatecalculation_aspx
         Dim __ctrl13 As System.Web.UI.WebControls.Label
         __ctrl13 = Me.__BuildControl__control193
         __parser.AddParsedSubObject(__ctrl13)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
         Dim __ctrl14 As System.Web.UI.HtmlControls.HtmlInputHidden
         __ctrl14 = Me.__BuildControl__control194
         __parser.AddParsedSubObject(__ctrl14)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: center;"">" & vbCrLf & "                                            "))
         Dim __ctrl15 As System.Web.UI.HtmlControls.HtmlInputCheckBox
         __ctrl15 = Me.__BuildControl__control195
         __parser.AddParsedSubObject(__ctrl15)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-align: center"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: center"">" & vbCrLf & "                                            "))
         Dim __ctrl16 As System.Web.UI.HtmlControls.HtmlInputCheckBox
         __ctrl16 = Me.__BuildControl__control196
         __parser.AddParsedSubObject(__ctrl16)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </body>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                </body>" & vbCrLf & "                            "))
 
     End Sub
 

@@ -19,8 +19,8 @@ Namespace ASP
             ' the bound slot is the value of the style attribute, between "style='" and "'>".
             Dim __ctrl2 As New System.Web.UI.DataBoundLiteralControl(2, 1)
             __ctrl2.TemplateControl = Me
-            __ctrl2.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style='")
-            __ctrl2.SetStaticString(1, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+            __ctrl2.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style='")
+            __ctrl2.SetStaticString(1, "'>" & vbCrLf & "                                            ")
 
             AddHandler __ctrl2.DataBinding, AddressOf __DataBind__control262
 
@@ -68,7 +68,7 @@ Namespace ASP
 
             ' The line break and spaces inside this style value are ordinary whitespace to CSS, so
             ' the label still gets both width and right alignment.
-            __ctrl2.Attributes("Style") = "width: 93%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                text-align: right;"
+            __ctrl2.Attributes("Style") = "width: 93%;" & vbCrLf & "                                                text-align: right;"
 
             AddHandler __ctrl2.DataBinding, AddressOf __DataBinding__control263
 
@@ -116,7 +116,7 @@ Namespace ASP
             __parser.AddParsedSubObject(__ctrl4)
 
 
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: right;"">" & vbCrLf & "                                            "))
 
 
             Dim __ctrl18 As System.Web.UI.WebControls.Label
@@ -126,7 +126,7 @@ Namespace ASP
             __parser.AddParsedSubObject(__ctrl18)
 
 
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
 
 
             Dim __ctrl21 As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -136,7 +136,7 @@ Namespace ASP
             __parser.AddParsedSubObject(__ctrl21)
 
 
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
 
 
             Dim __ctrl22 As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -146,7 +146,7 @@ Namespace ASP
             __parser.AddParsedSubObject(__ctrl22)
 
 
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
 
 
             Dim __ctrl23 As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -156,7 +156,7 @@ Namespace ASP
             __parser.AddParsedSubObject(__ctrl23)
 
 
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
 
 
             Dim __ctrl24 As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -166,7 +166,7 @@ Namespace ASP
             __parser.AddParsedSubObject(__ctrl24)
 
 
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
 
 
             Dim __ctrl25 As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -176,7 +176,7 @@ Namespace ASP
             __parser.AddParsedSubObject(__ctrl25)
 
 
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
 
 
             Dim __ctrl26 As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -186,7 +186,7 @@ Namespace ASP
             __parser.AddParsedSubObject(__ctrl26)
 
 
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
 
 
             Dim __ctrl27 As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -196,7 +196,7 @@ Namespace ASP
             __parser.AddParsedSubObject(__ctrl27)
 
 
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
 
 
             Dim __ctrl28 As System.Web.UI.HtmlControls.HtmlInputHidden
@@ -224,7 +224,7 @@ Namespace ASP
 
             ' This literal closes the last cell and the row opened in the item template. Every
             ' item must emit balanced row markup, or the footer's cells fall into the wrong row.
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </body>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                </body>" & vbCrLf & "                            "))
 
 
         End Sub
@@ -250,7 +250,7 @@ Namespace ASP
             __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
 
 
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        Total" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        Total" & vbCrLf & "                                    "))
 
 
             Return __ctrl
@@ -300,7 +300,7 @@ Namespace ASP
             __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
 
 
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        "))
 
 
             Dim __ctrl5 As System.Web.UI.WebControls.Label
@@ -310,7 +310,7 @@ Namespace ASP
             __parser.AddParsedSubObject(__ctrl5)
 
 
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    "))
 
 
             Return __ctrl
@@ -358,7 +358,7 @@ Namespace ASP
             __parser = CType(__ctrl, System.Web.UI.IParserAccessor)
 
 
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        "))
 
 
             Dim __ctrl5 As System.Web.UI.WebControls.Label
@@ -368,7 +368,7 @@ Namespace ASP
             __parser.AddParsedSubObject(__ctrl5)
 
 
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    "))
 
             AddHandler __ctrl2.DataBinding, AddressOf __DataBinding__control268
 
@@ -412,7 +412,7 @@ Namespace ASP
             __parser.AddParsedSubObject(__ctrl3)
 
 
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""width: 10%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    <td style=""width: 10%;"">" & vbCrLf & "                                    </td>" & vbCrLf & "                                    "))
 
 
             Dim __ctrl7 As System.Web.UI.HtmlControls.HtmlTableCell
@@ -422,7 +422,7 @@ Namespace ASP
             __parser.AddParsedSubObject(__ctrl7)
 
 
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    "))
 
 
             Dim __ctrl10 As System.Web.UI.HtmlControls.HtmlTableCell
@@ -434,7 +434,7 @@ Namespace ASP
 
             ' The footer closes the table that the header opened. Header and footer must be
             ' rendered together, or the table stays unclosed.
-            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </table>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+            __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                </tr>" & vbCrLf & "                                </table>" & vbCrLf & "                            "))
 
 
         End Sub
@@ -478,8 +478,8 @@ Namespace ASP
             __ctrl2.TemplateControl = Me
             ' The surgery header opens the table and its thead. The tax heading's style is left
             ' open at the end of this string, to be filled when the header binds.
-            __ctrl2.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <table id=""tblSurgery"" style=""margin-top: 1px;"" width=""100%"" border=""0"" class=""CommonTable""" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    cellspacing=""0"" cellpadding=""5"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <thead>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th width=""1%"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Sl#" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th width=""10%"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Surgery" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th width=""10%"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Date" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""width: 10%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Amount" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style='")
-            __ctrl2.SetStaticString(1, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Tax Amount" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th width=""3%"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </thead>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+            __ctrl2.SetStaticString(0, vbCrLf & "                                <table id=""tblSurgery"" style=""margin-top: 1px;"" width=""100%"" border=""0"" class=""CommonTable""" & vbCrLf & "                                    cellspacing=""0"" cellpadding=""5"">" & vbCrLf & "                                    <thead>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <th width=""1%"">" & vbCrLf & "                                                Sl#" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th width=""10%"">" & vbCrLf & "                                                Surgery" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th width=""10%"">" & vbCrLf & "                                                Date" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""width: 10%; text-align: right;"">" & vbCrLf & "                                                Amount" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style='")
+            __ctrl2.SetStaticString(1, "'>" & vbCrLf & "                                                Tax Amount" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th width=""3%"">" & vbCrLf & "                                            </th>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </thead>" & vbCrLf & "                            ")
 
             AddHandler __ctrl2.DataBinding, AddressOf __DataBind__control271
 
@@ -528,9 +528,9 @@ Namespace ASP
             ' order.
             Dim __ctrl2 As New System.Web.UI.DataBoundLiteralControl(3, 2)
             __ctrl2.TemplateControl = Me
-            __ctrl2.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <body>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-            __ctrl2.SetStaticString(1, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-            __ctrl2.SetStaticString(2, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+            __ctrl2.SetStaticString(0, vbCrLf & "                                <body>" & vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td style=""width: 1%;"">" & vbCrLf & "                                            ")
+            __ctrl2.SetStaticString(1, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%;"">" & vbCrLf & "                                            ")
+            __ctrl2.SetStaticString(2, vbCrLf & "                                            ")
 
             AddHandler __ctrl2.DataBinding, AddressOf __DataBind__control273
 
@@ -596,8 +596,8 @@ Namespace ASP
 
             Dim __ctrl2 As New System.Web.UI.DataBoundLiteralControl(2, 1)
             __ctrl2.TemplateControl = Me
-            __ctrl2.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-            __ctrl2.SetStaticString(1, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+            __ctrl2.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%;"">" & vbCrLf & "                                            ")
+            __ctrl2.SetStaticString(1, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-align: right;"">" & vbCrLf & "                                            ")
 
             AddHandler __ctrl2.DataBinding, AddressOf __DataBind__control275
 
@@ -636,7 +636,7 @@ Namespace ASP
 
             __ctrl2.CssClass = "lblDecimal"
 
-            __ctrl2.Attributes("Style") = "width: 93%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                text-align: right;"
+            __ctrl2.Attributes("Style") = "width: 93%;" & vbCrLf & "                                                text-align: right;"
 
             AddHandler __ctrl2.DataBinding, AddressOf __DataBinding__control276
 
@@ -829,8 +829,8 @@ Namespace ASP
 
             Dim __ctrl2 As New System.Web.UI.DataBoundLiteralControl(2, 1)
             __ctrl2.TemplateControl = Me
-            __ctrl2.SetStaticString(0, Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style='")
-            __ctrl2.SetStaticString(1, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+            __ctrl2.SetStaticString(0, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style='")
+            __ctrl2.SetStaticString(1, "'>" & vbCrLf & "                                            ")
 
             AddHandler __ctrl2.DataBinding, AddressOf __DataBind__control282
 
@@ -870,7 +870,7 @@ Namespace ASP
 
             __ctrl2.CssClass = "lblDecimal"
 
-            __ctrl2.Attributes("Style") = "width: 93%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                text-align: right;"
+            __ctrl2.Attributes("Style") = "width: 93%;" & vbCrLf & "                                                text-align: right;"
 
             AddHandler __ctrl2.DataBinding, AddressOf __DataBinding__control283
 

@@ -181,27 +181,27 @@ Partial Public Class ip_approximatecalculation_aspx
 
         lblRent = Me.__BuildControl__control142
         __parser.AddParsedSubObject(lblRent)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                            "))
 
         hdfrentamt = Me.__BuildControl__control143
         __parser.AddParsedSubObject(hdfrentamt)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-al" & _
-                    "ign: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-al" & _
+                    "ign: right;"">" & vbCrLf & "                                            "))
 
         lblDays = Me.__BuildControl__control144
         __parser.AddParsedSubObject(lblDays)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-al" & _
-                    "ign: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-al" & _
+                    "ign: right;"">" & vbCrLf & "                                            "))
 
         lblTax = Me.__BuildControl__control145
         __parser.AddParsedSubObject(lblTax)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-al" & _
-                    "ign: " & "center" & """>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-al" & _
+                    "ign: " & "center" & """>" & vbCrLf & "                                            "))
 
         chkPk = Me.__BuildControl__control146
         __parser.AddParsedSubObject(chkPk)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                </body>" & _
-                    "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        </td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                </body>" & _
+                    "" & vbCrLf & "                            "))
     End Sub
 
     '''<summary>
@@ -217,7 +217,7 @@ Partial Public Class ip_approximatecalculation_aspx
         CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 7%; text-align: left;")
 
         Dim parser As System.Web.UI.IParserAccessor = ctrl2
-        parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        Total" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        Total" & vbCrLf & "                                    "))
 
         ctrl = ctrl2
         __BuildControl__control148 = ctrl
@@ -267,12 +267,12 @@ Partial Public Class ip_approximatecalculation_aspx
         CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("style", "width: 8%; text-align: right;")
 
         Dim parser As System.Web.UI.IParserAccessor = ctrl2
-        parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        "))
 
         Dim lblnetItem As System.Web.UI.WebControls.Label
         lblnetItem = Me.__BuildControl__control151
         parser.AddParsedSubObject(lblnetItem)
-        parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    "))
 
         ctrl = ctrl2
         __BuildControl__control150 = ctrl
@@ -290,7 +290,7 @@ Partial Public Class ip_approximatecalculation_aspx
         ctrl2.ApplyStyleSheetSkin(Me)
         ctrl2.ID = "lblTotTax"
         ctrl2.CssClass = "lblDecimal"
-        CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            text-align: right;")
+        CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & vbCrLf & "                                            text-align: right;")
         ctrl = ctrl2
         __BuildControl__control152 = ctrl
     End Function
@@ -313,17 +313,17 @@ Partial Public Class ip_approximatecalculation_aspx
         Dim tdAmount As System.Web.UI.HtmlControls.HtmlTableCell
         tdAmount = Me.__BuildControl__control148
         __parser.AddParsedSubObject(tdAmount)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""width: 8%; text-align: ri" & _
-                    "ght;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    <td style=""width: 8%; text-align: ri" & _
+                    "ght;"">" & vbCrLf & "                                        "))
 
         lblDiscAmt = Me.__BuildControl__control149
         __parser.AddParsedSubObject(lblDiscAmt)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    </td>" & vbCrLf & "                                    "))
 
         tdBalance = Me.__BuildControl__control150
         __parser.AddParsedSubObject(tdBalance)
-        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""width: 1%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <td style=""wid" & _
-                    "th: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        "))
+        __parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    <td style=""width: 1%;"">" & vbCrLf & "                                    </td>" & vbCrLf & "                                    <td style=""wid" & _
+                    "th: 1%; text-align: right;"">" & vbCrLf & "                                        "))
 
         lblTotTax = Me.__BuildControl__control152
         __parser.AddParsedSubObject(lblTotTax)
@@ -357,20 +357,20 @@ Partial Public Class ip_approximatecalculation_aspx
         Dim ctrl2 As System.Web.UI.DataBoundLiteralControl
         ctrl2 = New System.Web.UI.DataBoundLiteralControl(2, 1)
         ctrl2.TemplateControl = Me
-        ctrl2.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <table id=""tblService"" style=""margin-top: 1p" & _
-                    "x;"" width=""100%"" border=""0"" class=""CommonTable""" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    cellspacing=""0"" cellpadding=""5"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                 " & _
-                    "                   <thead>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th width=""1%"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Sl#" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                              " & _
-                    "              </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""width: 1%; padding-left: 5px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Date" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "     " & _
-                    "                                       <th style=""width: 10%; padding-left: 5px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Procedure" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""width: 10%; padding-left: 5px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                     " & _
-                    "           Doctor" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""width: 1%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Units" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                               " & _
-                    "             <th style=""width: 10%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Rate" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""width: 10%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Disc%" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                         " & _
-                    "                   </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""width: 10%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Discount" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                          " & _
-                    "  <th style=""width: 10%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Net Amount" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""width: 10%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                     " & _
-                    "           Co-Pay%" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th style=""width: 10%; text-align: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Co-Payment" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            " & _
+        ctrl2.SetStaticString(0, "" & vbCrLf & "                                <table id=""tblService"" style=""margin-top: 1p" & _
+                    "x;"" width=""100%"" border=""0"" class=""CommonTable""" & vbCrLf & "                                    cellspacing=""0"" cellpadding=""5"">" & vbCrLf & "                 " & _
+                    "                   <thead>" & vbCrLf & "                                        <tr>" & vbCrLf & "                                            <th width=""1%"">" & vbCrLf & "                                                Sl#" & vbCrLf & "                              " & _
+                    "              </th>" & vbCrLf & "                                            <th style=""width: 1%; padding-left: 5px;"">" & vbCrLf & "                                                Date" & vbCrLf & "                                            </th>" & vbCrLf & "     " & _
+                    "                                       <th style=""width: 10%; padding-left: 5px;"">" & vbCrLf & "                                                Procedure" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""width: 10%; padding-left: 5px;"">" & vbCrLf & "                                     " & _
+                    "           Doctor" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""width: 1%; text-align: right;"">" & vbCrLf & "                                                Units" & vbCrLf & "                                            </th>" & vbCrLf & "                               " & _
+                    "             <th style=""width: 10%; text-align: right;"">" & vbCrLf & "                                                Rate" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""width: 10%; text-align: right;"">" & vbCrLf & "                                                Disc%" & vbCrLf & "                         " & _
+                    "                   </th>" & vbCrLf & "                                            <th style=""width: 10%; text-align: right;"">" & vbCrLf & "                                                Discount" & vbCrLf & "                                            </th>" & vbCrLf & "                                          " & _
+                    "  <th style=""width: 10%; text-align: right;"">" & vbCrLf & "                                                Net Amount" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""width: 10%; text-align: right;"">" & vbCrLf & "                                     " & _
+                    "           Co-Pay%" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""width: 10%; text-align: right;"">" & vbCrLf & "                                                Co-Payment" & vbCrLf & "                                            </th>" & vbCrLf & "                            " & _
                     "                <th style='")
-        ctrl2.SetStaticString(1, "'>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Tax Amount" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                       " & _
-                    "                     <th width=""12%"" style=""text-align: center;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                Covered" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            <th width=""10%"" style=""text-align: center"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                  " & _
-                    "                              Pk." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            </th>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    </thead>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                            ")
+        ctrl2.SetStaticString(1, "'>" & vbCrLf & "                                                Tax Amount" & vbCrLf & "                                            </th>" & vbCrLf & "                       " & _
+                    "                     <th width=""12%"" style=""text-align: center;"">" & vbCrLf & "                                                Covered" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th width=""10%"" style=""text-align: center"">" & vbCrLf & "                  " & _
+                    "                              Pk." & vbCrLf & "                                            </th>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </thead>" & vbCrLf & "                            ")
         AddHandler ctrl2.DataBinding, AddressOf Me.__DataBind__control154
         ctrl = ctrl2
         __BuildControl__control154 = ctrl
@@ -410,17 +410,17 @@ Partial Public Class ip_approximatecalculation_aspx
         Dim ctrl2 As System.Web.UI.DataBoundLiteralControl
         ctrl2 = New System.Web.UI.DataBoundLiteralControl(8, 7)
         ctrl2.TemplateControl = Me
-        ctrl2.SetStaticString(0, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                <body>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                    <tr>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""wid" & _
-                    "th: 1%;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        ctrl2.SetStaticString(1, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; padding-left: 5px;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        ctrl2.SetStaticString(2, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td title=""  ")
-        ctrl2.SetStaticString(3, """ style=""width: 1%; padding-left: 5px;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            max-width: 100px; text-overflow: ellipsis; overflow: hidden;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        ctrl2.SetStaticString(4, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td title="" ")
-        ctrl2.SetStaticString(5, """ style=""width: 1%; padding-left: 5px;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            max-width: 150px; text-overflow: ellipsis; overflow: hidden;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        ctrl2.SetStaticString(6, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-al" & _
-                    "ign: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
-        ctrl2.SetStaticString(7, "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        </td>" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                        <td style=""width: 1%; text-al" & _
-                    "ign: right;"">" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                            ")
+        ctrl2.SetStaticString(0, "" & vbCrLf & "                                <body>" & vbCrLf & "                                    <tr>" & vbCrLf & "                                        <td style=""wid" & _
+                    "th: 1%;"">" & vbCrLf & "                                            ")
+        ctrl2.SetStaticString(1, "" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; padding-left: 5px;"">" & vbCrLf & "                                            ")
+        ctrl2.SetStaticString(2, "" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td title=""  ")
+        ctrl2.SetStaticString(3, """ style=""width: 1%; padding-left: 5px;" & vbCrLf & "                                            max-width: 100px; text-overflow: ellipsis; overflow: hidden;"">" & vbCrLf & "                                            ")
+        ctrl2.SetStaticString(4, "" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td title="" ")
+        ctrl2.SetStaticString(5, """ style=""width: 1%; padding-left: 5px;" & vbCrLf & "                                            max-width: 150px; text-overflow: ellipsis; overflow: hidden;"">" & vbCrLf & "                                            ")
+        ctrl2.SetStaticString(6, "" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-al" & _
+                    "ign: right;"">" & vbCrLf & "                                            ")
+        ctrl2.SetStaticString(7, "" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-al" & _
+                    "ign: right;"">" & vbCrLf & "                                            ")
         AddHandler ctrl2.DataBinding, AddressOf Me.__DataBind__control156
         ctrl = ctrl2
         __BuildControl__control156 = ctrl
@@ -455,7 +455,7 @@ Partial Public Class ip_approximatecalculation_aspx
         ctrl2.ApplyStyleSheetSkin(Me)
         ctrl2.ID = "lblSvrRate"
         ctrl2.CssClass = "lblDecimal"
-        CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 100%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                text-align: right;")
+        CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 100%;" & vbCrLf & "                                                text-align: right;")
         AddHandler ctrl2.DataBinding, AddressOf Me.__DataBinding__control157
         ctrl = ctrl2
         __BuildControl__control157 = ctrl
@@ -484,7 +484,7 @@ Partial Public Class ip_approximatecalculation_aspx
         ctrl2.ApplyStyleSheetSkin(Me)
         ctrl2.ID = "lblTotTax"
         ctrl2.CssClass = "lblDecimalPer"
-        CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "                                                text-align: right;")
+        CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & vbCrLf & "                                                text-align: right;")
         AddHandler ctrl2.DataBinding, AddressOf Me.__DataBinding__control158
         ctrl = ctrl2
         __BuildControl__control158 = ctrl
