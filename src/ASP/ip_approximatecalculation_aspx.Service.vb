@@ -20,7 +20,7 @@ Namespace ASP
 
         Public Sub __DataBinding__control160(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As Label = CType(sender, Label)
-            Dim container As RepeaterItem = CType(CObj(target.BindingContainer), RepeaterItem)
+            Dim container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             Dim dataItem As Object = container.DataItem
             target.Text = Convert.ToString(dataItem("AMOUNT"), System.Globalization.CultureInfo.CurrentCulture)
         End Sub
@@ -37,7 +37,7 @@ Namespace ASP
 
         Public Sub __DataBinding__control161(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            Dim container As RepeaterItem = CType(CObj(target.BindingContainer), RepeaterItem)
+            Dim container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             Dim dataItem As Object = container.DataItem
             target.Value = Convert.ToString(dataItem("AMOUNT"), System.Globalization.CultureInfo.CurrentCulture)
         End Sub
@@ -54,7 +54,7 @@ Namespace ASP
 
         Public Sub __DataBinding__control162(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            Dim container As RepeaterItem = CType(CObj(target.BindingContainer), RepeaterItem)
+            Dim container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             Dim dataItem As Object = container.DataItem
             target.Value = Convert.ToString(dataItem("IP_COPAYMENT"), System.Globalization.CultureInfo.CurrentCulture)
         End Sub
@@ -71,7 +71,7 @@ Namespace ASP
 
         Public Sub __DataBinding__control163(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            Dim container As RepeaterItem = CType(CObj(target.BindingContainer), RepeaterItem)
+            Dim container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             Dim dataItem As Object = container.DataItem
             target.Value = Convert.ToString(dataItem("SVN_DISAMT"), System.Globalization.CultureInfo.CurrentCulture)
         End Sub
@@ -88,7 +88,7 @@ Namespace ASP
 
         Public Sub __DataBinding__control164(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            Dim container As RepeaterItem = CType(CObj(target.BindingContainer), RepeaterItem)
+            Dim container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             Dim dataItem As Object = container.DataItem
             target.Value = Convert.ToString(dataItem("Gross"), System.Globalization.CultureInfo.CurrentCulture)
         End Sub
@@ -108,7 +108,7 @@ Namespace ASP
 
         Public Sub __DataBinding__control165(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As Label = CType(sender, Label)
-            Dim container As RepeaterItem = CType(CObj(target.BindingContainer), RepeaterItem)
+            Dim container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             Dim dataItem As Object = container.DataItem
             target.Text = Convert.ToString(dataItem("IP_COPAYMENTPER"), System.Globalization.CultureInfo.CurrentCulture)
         End Sub
@@ -127,7 +127,7 @@ Namespace ASP
 
         Public Sub __DataBinding__control166(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As Label = CType(sender, Label)
-            Dim container As RepeaterItem = CType(CObj(target.BindingContainer), RepeaterItem)
+            Dim container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             Dim dataItem As Object = container.DataItem
             target.Text = Convert.ToString(dataItem("IP_COPAYMENT"), System.Globalization.CultureInfo.CurrentCulture)
         End Sub
@@ -147,7 +147,7 @@ Namespace ASP
 
         Public Sub __DataBind__control167(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-            Dim container As RepeaterItem = CType(CObj(target.BindingContainer), RepeaterItem)
+            Dim container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.SetDataBoundString(0, Convert.ToString(IIf(hidTaxEnabled.Value = "N", "Display:none", "width: 1%; text-align: right;"), System.Globalization.CultureInfo.CurrentCulture))
         End Sub
 
@@ -165,7 +165,7 @@ Namespace ASP
 
         Public Sub __DataBinding__control168(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As Label = CType(sender, Label)
-            Dim container As RepeaterItem = CType(CObj(target.BindingContainer), RepeaterItem)
+            Dim container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             Dim dataItem As Object = container.DataItem
             target.Text = Convert.ToString(dataItem("Tottax"), System.Globalization.CultureInfo.CurrentCulture)
         End Sub
@@ -182,7 +182,7 @@ Namespace ASP
 
         Public Sub __DataBinding__control169(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputHidden = CType(sender, HtmlInputHidden)
-            Dim container As RepeaterItem = CType(CObj(target.BindingContainer), RepeaterItem)
+            Dim container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             Dim dataItem As Object = container.DataItem
             target.Value = Convert.ToString(dataItem("Tottax"), System.Globalization.CultureInfo.CurrentCulture)
         End Sub
@@ -200,7 +200,7 @@ Namespace ASP
 
         Public Sub __DataBinding__control170(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputCheckBox = CType(sender, HtmlInputCheckBox)
-            Dim container As RepeaterItem = CType(CObj(target.BindingContainer), RepeaterItem)
+            Dim container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             Dim dataItem As Object = container.DataItem
             target.Checked = CBool(IIf(dataItem("RPC_SCHEME") = "Y", True, False))
         End Sub
@@ -217,7 +217,7 @@ Namespace ASP
 
         Public Sub __DataBinding__control171(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlInputCheckBox = CType(sender, HtmlInputCheckBox)
-            Dim container As RepeaterItem = CType(CObj(target.BindingContainer), RepeaterItem)
+            Dim container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             Dim dataItem As Object = container.DataItem
             target.Checked = CBool(IIf(dataItem("Pk_Code") = "N", False, True))
         End Sub
@@ -383,7 +383,7 @@ Namespace ASP
 
         Public Sub __DataBinding__control176(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As HtmlTableCell = CType(sender, HtmlTableCell)
-            Dim container As RepeaterItem = CType(CObj(target.BindingContainer), RepeaterItem)
+            Dim container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             CType(target, IAttributeAccessor).SetAttribute("style", Convert.ToString(IIf(hidTaxEnabled.Value = "N", "Display:none", "width: 8%;"), System.Globalization.CultureInfo.CurrentCulture))
         End Sub
 
@@ -478,7 +478,7 @@ Namespace ASP
 
         Public Sub __DataBind__control179(ByVal sender As Object, ByVal e As EventArgs)
             Dim target As DataBoundLiteralControl = CType(sender, DataBoundLiteralControl)
-            Dim container As RepeaterItem = CType(CObj(target.BindingContainer), RepeaterItem)
+            Dim container As RepeaterItem = CType(target.BindingContainer, RepeaterItem)
             target.SetDataBoundString(0, Convert.ToString(IIf(hidTaxEnabled.Value = "N", "Display:none", "width: 10%; text-align: right;"), System.Globalization.CultureInfo.CurrentCulture))
         End Sub
     End Class

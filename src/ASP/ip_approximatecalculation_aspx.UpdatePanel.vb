@@ -381,6 +381,7 @@ Partial Public Class ip_approximatecalculation_aspx
         panel.ContentTemplate = New CompiledTemplateBuilder(New BuildTemplateMethod(AddressOf __BuildControl__control11))
         panel.ID = "UpdatePanel1"
         panel.UpdateMode = UpdatePanelUpdateMode.Conditional
+        ' Mono's UpdatePanel does not implement IAttributeAccessor; CObj makes the cast a run-time test.
         TryCast(CObj(panel), IAttributeAccessor)?.SetAttribute("style", "height: 100%;")
         __BuildControl__control318(panel.Triggers)
         Return panel
