@@ -230,24 +230,24 @@ Namespace ASP
             Dim taxLabel As Label
             Dim taxHidden As HtmlInputHidden
             Dim insuredCheck, packageCheck As HtmlInputCheckBox
-            Dim label157, label158, label159, amountLabel As Label
+            Dim rateLabel, discountPerLabel, discountLabel, amountLabel As Label
             Dim serviceAmtHidden, copayAmtHidden, discAmtHidden, grossHidden As HtmlInputHidden
             Dim parser As IParserAccessor = __ctrl
             parser.AddParsedSubObject(rowStart)
-            label157 = __BuildControl__control157()
-            parser.AddParsedSubObject(label157)
+            rateLabel = __BuildControl__control157()
+            parser.AddParsedSubObject(rateLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf &
                 "                                        </td>" & vbCrLf &
                 "                                        <td style=""width: 1%; text-align: right;"">" & vbCrLf &
                 "                                            "))
-            label158 = __BuildControl__control158()
-            parser.AddParsedSubObject(label158)
+            discountPerLabel = __BuildControl__control158()
+            parser.AddParsedSubObject(discountPerLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf &
                 "                                        </td>" & vbCrLf &
                 "                                        <td style=""width: 1%; text-align: right;"">" & vbCrLf &
                 "                                            "))
-            label159 = __BuildControl__control159()
-            parser.AddParsedSubObject(label159)
+            discountLabel = __BuildControl__control159()
+            parser.AddParsedSubObject(discountLabel)
             parser.AddParsedSubObject(New LiteralControl(vbCrLf &
                 "                                        </td>" & vbCrLf &
                 "                                        <td style=""width: 1%; text-align: right;"">" & vbCrLf &
