@@ -13,7 +13,6 @@ Namespace ASP
 #Region "      HtmlTableCell  Section          "
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control262() As System.Web.UI.DataBoundLiteralControl
-            Dim __ctrl As System.Web.UI.DataBoundLiteralControl
 
             ' Two static strings and one bound slot render as static 0, bound 0, static 1. Here
             ' the bound slot is the value of the style attribute, between "style='" and "'>".
@@ -25,9 +24,7 @@ Namespace ASP
             AddHandler __ctrl2.DataBinding, AddressOf __DataBind__control262
 
 
-            __ctrl = __ctrl2
-
-            Return __ctrl
+            Return __ctrl2
 
         End Function
 
@@ -472,7 +469,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control271() As System.Web.UI.DataBoundLiteralControl
-            Dim __ctrl As System.Web.UI.DataBoundLiteralControl
 
             Dim __ctrl2 As New System.Web.UI.DataBoundLiteralControl(2, 1)
             __ctrl2.TemplateControl = Me
@@ -484,9 +480,7 @@ Namespace ASP
             AddHandler __ctrl2.DataBinding, AddressOf __DataBind__control271
 
 
-            __ctrl = __ctrl2
-
-            Return __ctrl
+            Return __ctrl2
 
         End Function
 
@@ -521,7 +515,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control273() As System.Web.UI.DataBoundLiteralControl
-            Dim __ctrl As System.Web.UI.DataBoundLiteralControl
 
             ' Three static strings and two bound slots render as static 0, serial number, static
             ' 1, surgery description, static 2. The slot indexes set when binding must match this
@@ -535,9 +528,7 @@ Namespace ASP
             AddHandler __ctrl2.DataBinding, AddressOf __DataBind__control273
 
 
-            __ctrl = __ctrl2
-
-            Return __ctrl
+            Return __ctrl2
 
         End Function
 
@@ -592,7 +583,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control275() As System.Web.UI.DataBoundLiteralControl
-            Dim __ctrl As System.Web.UI.DataBoundLiteralControl
 
             Dim __ctrl2 As New System.Web.UI.DataBoundLiteralControl(2, 1)
             __ctrl2.TemplateControl = Me
@@ -602,9 +592,7 @@ Namespace ASP
             AddHandler __ctrl2.DataBinding, AddressOf __DataBind__control275
 
 
-            __ctrl = __ctrl2
-
-            Return __ctrl
+            Return __ctrl2
 
         End Function
 
@@ -825,7 +813,6 @@ Namespace ASP
 
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control282() As System.Web.UI.DataBoundLiteralControl
-            Dim __ctrl As System.Web.UI.DataBoundLiteralControl
 
             Dim __ctrl2 As New System.Web.UI.DataBoundLiteralControl(2, 1)
             __ctrl2.TemplateControl = Me
@@ -835,9 +822,7 @@ Namespace ASP
             AddHandler __ctrl2.DataBinding, AddressOf __DataBind__control282
 
 
-            __ctrl = __ctrl2
-
-            Return __ctrl
+            Return __ctrl2
 
         End Function
 

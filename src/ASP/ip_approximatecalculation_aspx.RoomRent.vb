@@ -24,7 +24,6 @@ Partial Public Class ip_approximatecalculation_aspx
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control142() As System.Web.UI.WebControls.Label
-        Dim ctrl As System.Web.UI.WebControls.Label
         Dim ctrl2 As System.Web.UI.WebControls.Label
         ctrl2 = New System.Web.UI.WebControls.Label()
         ctrl2.TemplateControl = Me
@@ -33,8 +32,7 @@ Partial Public Class ip_approximatecalculation_aspx
         ctrl2.CssClass = "lblDecimal"
         CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
         AddHandler ctrl2.DataBinding, AddressOf Me.__DataBinding__control142
-        ctrl = ctrl2
-        __BuildControl__control142 = ctrl
+        Return ctrl2
     End Function
 
     '''<summary>
@@ -53,15 +51,13 @@ Partial Public Class ip_approximatecalculation_aspx
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control143() As System.Web.UI.HtmlControls.HtmlInputHidden
-        Dim ctrl As System.Web.UI.HtmlControls.HtmlInputHidden
         Dim ctrl2 As System.Web.UI.HtmlControls.HtmlInputHidden
         ctrl2 = New System.Web.UI.HtmlControls.HtmlInputHidden()
         ctrl2.TemplateControl = Me
         CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         ctrl2.ID = "hdfrentamt"
         AddHandler ctrl2.DataBinding, AddressOf Me.__DataBinding__control143
-        ctrl = ctrl2
-        __BuildControl__control143 = ctrl
+        Return ctrl2
     End Function
 
     '''<summary>
@@ -80,7 +76,6 @@ Partial Public Class ip_approximatecalculation_aspx
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control144() As System.Web.UI.WebControls.Label
-        Dim ctrl As System.Web.UI.WebControls.Label
         Dim ctrl2 As System.Web.UI.WebControls.Label
         ctrl2 = New System.Web.UI.WebControls.Label()
         ctrl2.TemplateControl = Me
@@ -88,8 +83,7 @@ Partial Public Class ip_approximatecalculation_aspx
         ctrl2.ID = "lblDays"
         CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
         AddHandler ctrl2.DataBinding, AddressOf Me.__DataBinding__control144
-        ctrl = ctrl2
-        __BuildControl__control144 = ctrl
+        Return ctrl2
     End Function
 
     '''<summary>
@@ -108,7 +102,6 @@ Partial Public Class ip_approximatecalculation_aspx
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control145() As System.Web.UI.WebControls.Label
-        Dim ctrl As System.Web.UI.WebControls.Label
         Dim ctrl2 As System.Web.UI.WebControls.Label
         ctrl2 = New System.Web.UI.WebControls.Label()
         ctrl2.TemplateControl = Me
@@ -117,8 +110,7 @@ Partial Public Class ip_approximatecalculation_aspx
         ctrl2.CssClass = "lblDecimal"
         CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
         AddHandler ctrl2.DataBinding, AddressOf Me.__DataBinding__control145
-        ctrl = ctrl2
-        __BuildControl__control145 = ctrl
+        Return ctrl2
     End Function
 
     '''<summary>
@@ -137,15 +129,13 @@ Partial Public Class ip_approximatecalculation_aspx
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control146() As System.Web.UI.HtmlControls.HtmlInputCheckBox
-        Dim ctrl As System.Web.UI.HtmlControls.HtmlInputCheckBox
         Dim ctrl2 As System.Web.UI.HtmlControls.HtmlInputCheckBox
         ctrl2 = New System.Web.UI.HtmlControls.HtmlInputCheckBox()
         ctrl2.TemplateControl = Me
         CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("type", "checkbox")
         ctrl2.ID = "chkPk"
         AddHandler ctrl2.DataBinding, AddressOf Me.__DataBinding__control146
-        ctrl = ctrl2
-        __BuildControl__control146 = ctrl
+        Return ctrl2
     End Function
 
     '''<summary>
@@ -209,7 +199,6 @@ Partial Public Class ip_approximatecalculation_aspx
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control148() As System.Web.UI.HtmlControls.HtmlTableCell
-        Dim ctrl As System.Web.UI.HtmlControls.HtmlTableCell
         Dim ctrl2 As System.Web.UI.HtmlControls.HtmlTableCell
         ctrl2 = New System.Web.UI.HtmlControls.HtmlTableCell("td")
         ctrl2.TemplateControl = Me
@@ -219,8 +208,7 @@ Partial Public Class ip_approximatecalculation_aspx
         Dim parser As System.Web.UI.IParserAccessor = ctrl2
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                        Total" & vbCrLf & "                                    "))
 
-        ctrl = ctrl2
-        __BuildControl__control148 = ctrl
+        Return ctrl2
     End Function
 
     '''<summary>
@@ -228,15 +216,13 @@ Partial Public Class ip_approximatecalculation_aspx
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control149() As System.Web.UI.WebControls.Label
-        Dim ctrl As System.Web.UI.WebControls.Label
         Dim ctrl2 As System.Web.UI.WebControls.Label
         ctrl2 = New System.Web.UI.WebControls.Label()
         ctrl2.TemplateControl = Me
         ctrl2.ApplyStyleSheetSkin(Me)
         ctrl2.ID = "lblDiscAmt"
         CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
-        ctrl = ctrl2
-        __BuildControl__control149 = ctrl
+        Return ctrl2
     End Function
 
     '''<summary>
@@ -244,14 +230,12 @@ Partial Public Class ip_approximatecalculation_aspx
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control151() As System.Web.UI.WebControls.Label
-        Dim ctrl As System.Web.UI.WebControls.Label
         Dim ctrl2 As System.Web.UI.WebControls.Label
         ctrl2 = New System.Web.UI.WebControls.Label()
         ctrl2.ApplyStyleSheetSkin(Me)
         ctrl2.ID = "lblnetItem"
         CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
-        ctrl = ctrl2
-        __BuildControl__control151 = ctrl
+        Return ctrl2
     End Function
 
     '''<summary>
@@ -259,7 +243,6 @@ Partial Public Class ip_approximatecalculation_aspx
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control150() As System.Web.UI.HtmlControls.HtmlTableCell
-        Dim ctrl As System.Web.UI.HtmlControls.HtmlTableCell
         Dim ctrl2 As System.Web.UI.HtmlControls.HtmlTableCell
         ctrl2 = New System.Web.UI.HtmlControls.HtmlTableCell("td")
         ctrl2.TemplateControl = Me
@@ -274,8 +257,7 @@ Partial Public Class ip_approximatecalculation_aspx
         parser.AddParsedSubObject(lblnetItem)
         parser.AddParsedSubObject(New System.Web.UI.LiteralControl("" & vbCrLf & "                                    "))
 
-        ctrl = ctrl2
-        __BuildControl__control150 = ctrl
+        Return ctrl2
     End Function
 
     '''<summary>
@@ -283,7 +265,6 @@ Partial Public Class ip_approximatecalculation_aspx
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control152() As System.Web.UI.WebControls.Label
-        Dim ctrl As System.Web.UI.WebControls.Label
         Dim ctrl2 As System.Web.UI.WebControls.Label
         ctrl2 = New System.Web.UI.WebControls.Label()
         ctrl2.TemplateControl = Me
@@ -291,8 +272,7 @@ Partial Public Class ip_approximatecalculation_aspx
         ctrl2.ID = "lblTotTax"
         ctrl2.CssClass = "lblDecimal"
         CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & vbCrLf & "                                            text-align: right;")
-        ctrl = ctrl2
-        __BuildControl__control152 = ctrl
+        Return ctrl2
     End Function
 
     '''<summary>
@@ -335,7 +315,6 @@ Partial Public Class ip_approximatecalculation_aspx
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControlrptPtBillSearch() As System.Web.UI.WebControls.Repeater
-        Dim ctrl As System.Web.UI.WebControls.Repeater
         Dim r As System.Web.UI.WebControls.Repeater
         r = New System.Web.UI.WebControls.Repeater()
         Me.rptPtBillSearch = r
@@ -344,8 +323,7 @@ Partial Public Class ip_approximatecalculation_aspx
         r.FooterTemplate = New System.Web.UI.CompiledTemplateBuilder(New System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control147))
         r.ID = "rptPtBillSearch"
         r.Visible = False
-        ctrl = r
-        __BuildControlrptPtBillSearch = ctrl
+        Return r
     End Function
 
     '''<summary>
@@ -353,7 +331,6 @@ Partial Public Class ip_approximatecalculation_aspx
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control154() As System.Web.UI.DataBoundLiteralControl
-        Dim ctrl As System.Web.UI.DataBoundLiteralControl
         Dim ctrl2 As System.Web.UI.DataBoundLiteralControl
         ctrl2 = New System.Web.UI.DataBoundLiteralControl(2, 1)
         ctrl2.TemplateControl = Me
@@ -372,8 +349,7 @@ Partial Public Class ip_approximatecalculation_aspx
                     "                     <th width=""12%"" style=""text-align: center;"">" & vbCrLf & "                                                Covered" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th width=""10%"" style=""text-align: center"">" & vbCrLf & "                  " & _
                     "                              Pk." & vbCrLf & "                                            </th>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </thead>" & vbCrLf & "                            ")
         AddHandler ctrl2.DataBinding, AddressOf Me.__DataBind__control154
-        ctrl = ctrl2
-        __BuildControl__control154 = ctrl
+        Return ctrl2
     End Function
 
     '''<summary>
@@ -406,7 +382,6 @@ Partial Public Class ip_approximatecalculation_aspx
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control156() As System.Web.UI.DataBoundLiteralControl
-        Dim ctrl As System.Web.UI.DataBoundLiteralControl
         Dim ctrl2 As System.Web.UI.DataBoundLiteralControl
         ctrl2 = New System.Web.UI.DataBoundLiteralControl(8, 7)
         ctrl2.TemplateControl = Me
@@ -422,8 +397,7 @@ Partial Public Class ip_approximatecalculation_aspx
         ctrl2.SetStaticString(7, "" & vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 1%; text-al" & _
                     "ign: right;"">" & vbCrLf & "                                            ")
         AddHandler ctrl2.DataBinding, AddressOf Me.__DataBind__control156
-        ctrl = ctrl2
-        __BuildControl__control156 = ctrl
+        Return ctrl2
     End Function
 
     '''<summary>
@@ -448,7 +422,6 @@ Partial Public Class ip_approximatecalculation_aspx
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control157() As System.Web.UI.WebControls.Label
-        Dim ctrl As System.Web.UI.WebControls.Label
         Dim ctrl2 As System.Web.UI.WebControls.Label
         ctrl2 = New System.Web.UI.WebControls.Label()
         ctrl2.TemplateControl = Me
@@ -457,8 +430,7 @@ Partial Public Class ip_approximatecalculation_aspx
         ctrl2.CssClass = "lblDecimal"
         CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 100%;" & vbCrLf & "                                                text-align: right;")
         AddHandler ctrl2.DataBinding, AddressOf Me.__DataBinding__control157
-        ctrl = ctrl2
-        __BuildControl__control157 = ctrl
+        Return ctrl2
     End Function
 
     '''<summary>
@@ -477,7 +449,6 @@ Partial Public Class ip_approximatecalculation_aspx
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control158() As System.Web.UI.WebControls.Label
-        Dim ctrl As System.Web.UI.WebControls.Label
         Dim ctrl2 As System.Web.UI.WebControls.Label
         ctrl2 = New System.Web.UI.WebControls.Label()
         ctrl2.TemplateControl = Me
@@ -486,8 +457,7 @@ Partial Public Class ip_approximatecalculation_aspx
         ctrl2.CssClass = "lblDecimalPer"
         CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%;" & vbCrLf & "                                                text-align: right;")
         AddHandler ctrl2.DataBinding, AddressOf Me.__DataBinding__control158
-        ctrl = ctrl2
-        __BuildControl__control158 = ctrl
+        Return ctrl2
     End Function
 
     '''<summary>
@@ -506,7 +476,6 @@ Partial Public Class ip_approximatecalculation_aspx
     '''</summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control159() As System.Web.UI.WebControls.Label
-        Dim ctrl As System.Web.UI.WebControls.Label
         Dim ctrl2 As System.Web.UI.WebControls.Label
         ctrl2 = New System.Web.UI.WebControls.Label()
         ctrl2.TemplateControl = Me
@@ -515,8 +484,7 @@ Partial Public Class ip_approximatecalculation_aspx
         ctrl2.CssClass = "lblDecimal"
         CType(ctrl2, System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
         AddHandler ctrl2.DataBinding, AddressOf Me.__DataBinding__control159
-        ctrl = ctrl2
-        __BuildControl__control159 = ctrl
+        Return ctrl2
     End Function
 
     '''<summary>

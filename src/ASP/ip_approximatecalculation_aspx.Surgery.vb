@@ -14,7 +14,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control284() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
 
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlInputHidden
@@ -25,8 +24,7 @@ Partial Public Class ip_approximatecalculation_aspx
 
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control284
 
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -54,7 +52,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control285() As Global.System.Web.UI.DataBoundLiteralControl
 
-        Dim ctrl As Global.System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
 
         __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2, 1)
@@ -65,8 +62,7 @@ Partial Public Class ip_approximatecalculation_aspx
 
         __ctrl.SetStaticString(1, "' style=""margin-top: 2px;" & vbCrLf & "                                                margin-left: 5px; margin-right: 5px; display: inline; visibility: hidden;"" />" & vbCrLf & "                                        </td>" & vbCrLf & "                                    </tr>" & vbCrLf & "                                </body>" & vbCrLf & "                            ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control285
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -172,7 +168,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control288() As Global.System.Web.UI.WebControls.Label
 
-        Dim ctrl As Global.System.Web.UI.WebControls.Label
         Dim __ctrl As Global.System.Web.UI.WebControls.Label
 
         __ctrl = New Global.System.Web.UI.WebControls.Label
@@ -181,8 +176,7 @@ Partial Public Class ip_approximatecalculation_aspx
         __ctrl.ID = "lblTotal"
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: left;")
         __ctrl.Text = "Total"
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -194,7 +188,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control287() As Global.System.Web.UI.HtmlControls.HtmlTableCell
 
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
@@ -213,8 +206,7 @@ Partial Public Class ip_approximatecalculation_aspx
         __parser.AddParsedSubObject(__ctrl17)
 
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                    "))
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -226,7 +218,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control290() As Global.System.Web.UI.WebControls.Label
 
-        Dim ctrl As Global.System.Web.UI.WebControls.Label
         Dim __ctrl As Global.System.Web.UI.WebControls.Label
 
         __ctrl = New Global.System.Web.UI.WebControls.Label
@@ -235,8 +226,7 @@ Partial Public Class ip_approximatecalculation_aspx
         __ctrl.ID = "lblnetItem"
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
         __ctrl.Text = "Total"
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -248,7 +238,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control289() As Global.System.Web.UI.HtmlControls.HtmlTableCell
 
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
@@ -267,8 +256,7 @@ Partial Public Class ip_approximatecalculation_aspx
         __parser.AddParsedSubObject(__ctrl18)
 
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                    "))
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -280,7 +268,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control292() As Global.System.Web.UI.WebControls.Label
 
-        Dim ctrl As Global.System.Web.UI.WebControls.Label
         Dim __ctrl As Global.System.Web.UI.WebControls.Label
 
         __ctrl = New Global.System.Web.UI.WebControls.Label
@@ -288,8 +275,7 @@ Partial Public Class ip_approximatecalculation_aspx
         __ctrl.ApplyStyleSheetSkin(Me)
         __ctrl.ID = "lblTottax"
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -301,7 +287,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control291() As Global.System.Web.UI.HtmlControls.HtmlTableCell
 
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlTableCell
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlTableCell("td")
@@ -320,8 +305,7 @@ Partial Public Class ip_approximatecalculation_aspx
 
         __parser.AddParsedSubObject(New Global.System.Web.UI.LiteralControl(vbCrLf & "                                    "))
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control291
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -380,7 +364,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControlrptSurgery() As Global.System.Web.UI.WebControls.Repeater
 
-        Dim ctrl As Global.System.Web.UI.WebControls.Repeater
         Dim __ctrl As Global.System.Web.UI.WebControls.Repeater
 
         __ctrl = New Global.System.Web.UI.WebControls.Repeater
@@ -392,8 +375,7 @@ Partial Public Class ip_approximatecalculation_aspx
         __ctrl.FooterTemplate = New Global.System.Web.UI.CompiledTemplateBuilder(New Global.System.Web.UI.BuildTemplateMethod(AddressOf Me.__BuildControl__control286))
         __ctrl.ID = "rptSurgery"
         __ctrl.Visible = False
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -405,7 +387,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control294() As Global.System.Web.UI.DataBoundLiteralControl
 
-        Dim ctrl As Global.System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
 
         __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(2, 1)
@@ -416,8 +397,7 @@ Partial Public Class ip_approximatecalculation_aspx
 
         __ctrl.SetStaticString(1, "'>" & vbCrLf & "                                                Tax Amount" & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""width: 1%; text-align: center;"">" & vbCrLf & "                                                Ins." & vbCrLf & "                                            </th>" & vbCrLf & "                                            <th style=""width: 1%; text-align: center;"">" & vbCrLf & "                                                Pk." & vbCrLf & "                                            </th>" & vbCrLf & "                                        </tr>" & vbCrLf & "                                    </thead>" & vbCrLf & "                            ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control294
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -463,7 +443,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control296() As Global.System.Web.UI.DataBoundLiteralControl
 
-        Dim ctrl As Global.System.Web.UI.DataBoundLiteralControl
         Dim __ctrl As Global.System.Web.UI.DataBoundLiteralControl
 
         __ctrl = New Global.System.Web.UI.DataBoundLiteralControl(5, 4)
@@ -480,8 +459,7 @@ Partial Public Class ip_approximatecalculation_aspx
 
         __ctrl.SetStaticString(4, vbCrLf & "                                        </td>" & vbCrLf & "                                        <td style=""width: 5%; text-align: right;"">" & vbCrLf & "                                            ")
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBind__control296
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -516,7 +494,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control297() As Global.System.Web.UI.WebControls.Label
 
-        Dim ctrl As Global.System.Web.UI.WebControls.Label
         Dim __ctrl As Global.System.Web.UI.WebControls.Label
 
         __ctrl = New Global.System.Web.UI.WebControls.Label
@@ -527,8 +504,7 @@ Partial Public Class ip_approximatecalculation_aspx
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
         __ctrl.CssClass = "lblDecimal"
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control297
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -555,7 +531,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control298() As Global.System.Web.UI.WebControls.Label
 
-        Dim ctrl As Global.System.Web.UI.WebControls.Label
         Dim __ctrl As Global.System.Web.UI.WebControls.Label
 
         __ctrl = New Global.System.Web.UI.WebControls.Label
@@ -566,8 +541,7 @@ Partial Public Class ip_approximatecalculation_aspx
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
         __ctrl.CssClass = "lblDecimalPer"
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control298
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -594,7 +568,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control299() As Global.System.Web.UI.WebControls.Label
 
-        Dim ctrl As Global.System.Web.UI.WebControls.Label
         Dim __ctrl As Global.System.Web.UI.WebControls.Label
 
         __ctrl = New Global.System.Web.UI.WebControls.Label
@@ -605,8 +578,7 @@ Partial Public Class ip_approximatecalculation_aspx
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
         __ctrl.CssClass = "lblDecimal"
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control299
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -633,7 +605,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control300() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
 
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlInputHidden
@@ -642,8 +613,7 @@ Partial Public Class ip_approximatecalculation_aspx
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         __ctrl.ID = "hdfdisamt"
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control300
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -670,7 +640,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control301() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
 
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlInputHidden
@@ -679,8 +648,7 @@ Partial Public Class ip_approximatecalculation_aspx
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         __ctrl.ID = "hdfgross"
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control301
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -707,7 +675,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control302() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
 
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlInputHidden
@@ -716,8 +683,7 @@ Partial Public Class ip_approximatecalculation_aspx
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         __ctrl.ID = "hdfCopay"
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control302
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -744,7 +710,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control303() As Global.System.Web.UI.WebControls.Label
 
-        Dim ctrl As Global.System.Web.UI.WebControls.Label
         Dim __ctrl As Global.System.Web.UI.WebControls.Label
 
         __ctrl = New Global.System.Web.UI.WebControls.Label
@@ -755,8 +720,7 @@ Partial Public Class ip_approximatecalculation_aspx
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("Style", "width: 93%; text-align: right;")
         __ctrl.CssClass = "lblDecimal"
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control303
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
@@ -783,7 +747,6 @@ Partial Public Class ip_approximatecalculation_aspx
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
     Private Function __BuildControl__control304() As Global.System.Web.UI.HtmlControls.HtmlInputHidden
 
-        Dim ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
         Dim __ctrl As Global.System.Web.UI.HtmlControls.HtmlInputHidden
 
         __ctrl = New Global.System.Web.UI.HtmlControls.HtmlInputHidden
@@ -792,8 +755,7 @@ Partial Public Class ip_approximatecalculation_aspx
         CType(__ctrl, Global.System.Web.UI.IAttributeAccessor).SetAttribute("type", "hidden")
         __ctrl.ID = "hdfvisitamt"
         AddHandler __ctrl.DataBinding, AddressOf Me.__DataBinding__control304
-        ctrl = __ctrl
-        Return ctrl
+        Return __ctrl
     End Function
 
     '''<summary>
