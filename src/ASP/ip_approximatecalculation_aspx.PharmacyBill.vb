@@ -10,7 +10,6 @@ Namespace ASP
     Partial Public Class ip_approximatecalculation_aspx
         Inherits Global.IP_ApproximateCalculation
 
-#Region "      HtmlTableCell  Section          "
         <System.Diagnostics.DebuggerNonUserCode()>
         Private Function __BuildControl__control262() As System.Web.UI.DataBoundLiteralControl
 
@@ -878,7 +877,6 @@ Namespace ASP
         End Sub
 
 
-#End Region
 
     End Class
 
